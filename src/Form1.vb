@@ -1,0 +1,170 @@
+Imports PdfSharp.Drawing
+Imports PdfSharp.Pdf
+Imports PdfSharp
+Imports System.IO
+Imports System.Security.Cryptography
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Public pid As String
+    Public pcaption As String
+    Private n As Integer
+
+    Friend WithEvents txtsaveaswatermark As System.Windows.Forms.TextBox
+    Friend WithEvents txtwatermarkinput As System.Windows.Forms.TextBox
+    Friend WithEvents rbAppbackpdf As System.Windows.Forms.RadioButton
+    Friend WithEvents txtinputpdf As System.Windows.Forms.TextBox
+    Friend WithEvents rbpdfwatermark As System.Windows.Forms.RadioButton
+    Friend WithEvents rbAppbackimage As System.Windows.Forms.RadioButton
+    Friend WithEvents txtinputimage As System.Windows.Forms.TextBox
+    Friend WithEvents rbimagewatermark As System.Windows.Forms.RadioButton
+    Friend WithEvents Axwatermark As AxAcroPDFLib.AxAcroPDF
+
+#Region "Watermark Apply"
+    Private Sub cmdapplywatermark_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' The file in txtwatermarkinput is the document being watermarked. The PDF or image
+        ' becomes the background or stamp layer.
+        If Not Check_As_PDF(txtwatermarkinput.Text) Then Exit Sub
+        If Not Check_As_Saveas(txtsaveaswatermark.Text) Then Exit Sub
+
+        If rbpdfwatermark.Checked = True Then
+            If Not Check_As_PDF(txtinputpdf.Text) Then Exit Sub
+            If rbAppbackpdf.Checked = True Then
+                ' 1 puts the layer behind each page and 0 puts it over each page.
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, 1)
+            Else
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, 0)
+            End If
+            Dim a As MsgBoxResult
+            a = MsgBox("Successfully the given file is WaterMarked!" & vbNewLine & vbNewLine & "Do you want open?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
+
+            If a = MsgBoxResult.Yes Then
+                ' Starting a file path opens it with the program Windows associates with PDF
+                ' files.
+                System.Diagnostics.Process.Start(txtsaveaswatermark.Text)
+            End If
+
+        ElseIf rbimagewatermark.Checked = True Then
+            If Not Check_As_Image(txtinputimage.Text) Then Exit Sub
+            ' An image is first turned into a temporary PDF because pdftk layers only PDF files.
+            ' The same temp name is reused on every run.
+            WATERMARK.Create_PDF_From_Image(txtinputimage.Text, System.IO.Path.GetTempPath() & "\tempsivxhypotek1.pdf")
+            If rbAppbackimage.Checked = True Then
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "\tempsivxhypotek1.pdf", txtsaveaswatermark.Text, 1)
+            Else
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "\tempsivxhypotek1.pdf", txtsaveaswatermark.Text, 0)
+            End If
+            Dim b As MsgBoxResult
+            b = MsgBox("Successfully the given file is WaterMarked!" & vbNewLine & vbNewLine & "Do you want open?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
+
+            If b = MsgBoxResult.Yes Then
+                System.Diagnostics.Process.Start(txtsaveaswatermark.Text)
+            End If
+        End If
+    End Sub
+
+    Private Sub cmdpdfpreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' The viewer is cleared first, so a failed check leaves it empty instead of showing an old
+        ' preview.
+        Axwatermark.src = ""
+        If Not Check_As_PDF(txtwatermarkinput.Text) Then Exit Sub
+        If Not Check_As_PDF(txtinputpdf.Text) Then Exit Sub
+        Dim f As New IO.FileInfo(txtwatermarkinput.Text)
+        Dim a As String
+        a = System.IO.Path.GetTempPath()
+        ' Overwrite is True so repeated previews can replace the previous temp file.
+        f.CopyTo(a + "\tempsivxhypotek.pdf", True)
+        If rbAppbackpdf.Checked = True Then
+            Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, a + "\tempsivxhypotek.pdf", 1)
+        Else
+            Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, a + "\tempsivxhypotek.pdf", 0)
+        End If
+        Axwatermark.src = (a + "tempsivxhypotek.pdf")
+    End Sub
+
+    Private Sub cmdimagepreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Not Check_As_PDF(txtwatermarkinput.Text) Then Exit Sub
+        If Not Check_As_Image(txtinputimage.Text) Then Exit Sub
+        ' Copy file using FileInfo object.
+        Dim f As New IO.FileInfo(txtwatermarkinput.Text)
+        Dim a As String
+        a = System.IO.Path.GetTempPath()
+        f.CopyTo(a + "\tempsivxhypotek.pdf", True)
+        WATERMARK.Create_PDF_From_Image(txtinputimage.Text, a + "\tempsivxhypotek1.pdf")
+        Dim t As New IO.FileInfo(a + "\tempsivxhypotek1.pdf")
+        ' Checks that the image conversion produced a file before pdftk reads it.
+        If (t.Exists = True) Then
+            If rbAppbackimage.Checked = True Then
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "\tempsivxhypotek1.pdf", a + "\tempsivxhypotek.pdf", 1)
+            Else
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "\tempsivxhypotek1.pdf", a + "\tempsivxhypotek.pdf", 0)
+            End If
+            Axwatermark.src = (a + "\tempsivxhypotek.pdf")
+        Else
+            MsgBox("Wait for some time!", MsgBoxStyle.OkOnly)
+            If rbAppbackpdf.Checked = True Then
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "\tempsivxhypotek1.pdf", a + "\tempsivxhypotek.pdf", 1)
+            Else
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "\tempsivxhypotek1.pdf", a + "\tempsivxhypotek.pdf", 0)
+            End If
+            Axwatermark.src = (a + "\tempsivxhypotek.pdf")
+        End If
+    End Sub
+    ''' <summary>
+    ''' Runs pdftk on Source_Filename and writes Destination_Filename with Back_Filename laid behind
+    ''' every page when bool is True, or over every page when False. Callers pass 1 or 0, which
+    ''' convert to True or False.
+    ''' </summary>
+    Private Sub Apply_PDF_As_Background_Or_Stamp(ByVal Source_Filename As String, ByVal Back_Filename As String, ByVal Destination_Filename As String, ByVal bool As Boolean)
+        ' Chr(34) is a double quote. Each path is quoted so that spaces in a path do not split it
+        ' into several pdftk arguments.
+        Dim comma As String = Chr(34)
+        Dim f As String
+        If bool = True Then
+            f = " background " + comma + Back_Filename + comma
+        Else
+            f = " stamp " + comma + Back_Filename + comma
+        End If
+        Dim args As String = " " + comma + Source_Filename + comma + f + " output " + comma + Destination_Filename + comma
+
+        Dim p As New Process
+        p.StartInfo.FileName = "pdftk.exe"
+        ' dont_ask makes pdftk overwrite an existing output file without prompting. The window is
+        ' hidden, so nobody could answer a prompt.
+        p.StartInfo.Arguments = args + " dont_ask"
+        p.StartInfo.CreateNoWindow = True
+        p.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
+        p.Start()
+        ' If pdftk has already finished, no dialog is shown. ShowDialog blocks until Progress
+        ' closes after the process exits, so callers can use the output file once this returns.
+        If p.HasExited = False Then
+            ' pid and pcaption must be set before ShowDialog because Progress reads them when it
+            ' paints.
+            pid = p.Id
+            pcaption = ("WaterMarking " + Source_Filename + "...")
+            Progress.ShowDialog()
+        End If
+
+    End Sub
+#End Region
+#Region "Link Click"
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+
+        Dim a As String
+        Dim ic As String
+        ic = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
+        a = ic + "\Internet Explorer\IEXPLORE.EXE " + "https://sourceforge.net/projects/pdfexploiter"
+        Call Shell(a, AppWinStyle.MinimizedFocus)
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+
+        Dim a As String
+        Dim ic As String
+        ic = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
+        a = ic + "\Internet Explorer\IEXPLORE.EXE " + "https://sourceforge.net/projects/pdfexploiter"
+        Call Shell(a, AppWinStyle.MinimizedFocus)
+    End Sub
+#End Region
+
+End Class
