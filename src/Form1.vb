@@ -48,11 +48,11 @@ Partial Public Class Form1
             If Not Check_As_Image(txtinputimage.Text) Then Exit Sub
             ' An image is first turned into a temporary PDF because pdftk layers only PDF files.
             ' The same temp name is reused on every run.
-            WATERMARK.Create_PDF_From_Image(txtinputimage.Text, System.IO.Path.GetTempPath() & "\tempsivxhypotek1.pdf")
+            WATERMARK.Create_PDF_From_Image(txtinputimage.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf")
             If rbAppbackimage.Checked = True Then
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "\tempsivxhypotek1.pdf", txtsaveaswatermark.Text, 1)
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, 1)
             Else
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "\tempsivxhypotek1.pdf", txtsaveaswatermark.Text, 0)
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, 0)
             End If
             Dim b As MsgBoxResult
             b = MsgBox("Successfully the given file is WaterMarked!" & vbNewLine & vbNewLine & "Do you want open?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
@@ -69,15 +69,15 @@ Partial Public Class Form1
         Axwatermark.src = ""
         If Not Check_As_PDF(txtwatermarkinput.Text) Then Exit Sub
         If Not Check_As_PDF(txtinputpdf.Text) Then Exit Sub
-        Dim f As New IO.FileInfo(txtwatermarkinput.Text)
+        Dim f As New System.IO.FileInfo(txtwatermarkinput.Text)
         Dim a As String
         a = System.IO.Path.GetTempPath()
         ' Overwrite is True so repeated previews can replace the previous temp file.
-        f.CopyTo(a + "\tempsivxhypotek.pdf", True)
+        f.CopyTo(a + "tempsivxhypotek.pdf", True)
         If rbAppbackpdf.Checked = True Then
-            Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, a + "\tempsivxhypotek.pdf", 1)
+            Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, a + "tempsivxhypotek.pdf", 1)
         Else
-            Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, a + "\tempsivxhypotek.pdf", 0)
+            Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, a + "tempsivxhypotek.pdf", 0)
         End If
         Axwatermark.src = (a + "tempsivxhypotek.pdf")
     End Sub
@@ -86,28 +86,28 @@ Partial Public Class Form1
         If Not Check_As_PDF(txtwatermarkinput.Text) Then Exit Sub
         If Not Check_As_Image(txtinputimage.Text) Then Exit Sub
         ' Copy file using FileInfo object.
-        Dim f As New IO.FileInfo(txtwatermarkinput.Text)
+        Dim f As New System.IO.FileInfo(txtwatermarkinput.Text)
         Dim a As String
         a = System.IO.Path.GetTempPath()
-        f.CopyTo(a + "\tempsivxhypotek.pdf", True)
-        WATERMARK.Create_PDF_From_Image(txtinputimage.Text, a + "\tempsivxhypotek1.pdf")
-        Dim t As New IO.FileInfo(a + "\tempsivxhypotek1.pdf")
+        f.CopyTo(a + "tempsivxhypotek.pdf", True)
+        WATERMARK.Create_PDF_From_Image(txtinputimage.Text, a + "tempsivxhypotek1.pdf")
+        Dim t As New System.IO.FileInfo(a + "tempsivxhypotek1.pdf")
         ' Checks that the image conversion produced a file before pdftk reads it.
         If (t.Exists = True) Then
             If rbAppbackimage.Checked = True Then
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "\tempsivxhypotek1.pdf", a + "\tempsivxhypotek.pdf", 1)
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "tempsivxhypotek1.pdf", a + "tempsivxhypotek.pdf", 1)
             Else
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "\tempsivxhypotek1.pdf", a + "\tempsivxhypotek.pdf", 0)
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "tempsivxhypotek1.pdf", a + "tempsivxhypotek.pdf", 0)
             End If
-            Axwatermark.src = (a + "\tempsivxhypotek.pdf")
+            Axwatermark.src = (a + "tempsivxhypotek.pdf")
         Else
             MsgBox("Wait for some time!", MsgBoxStyle.OkOnly)
             If rbAppbackpdf.Checked = True Then
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "\tempsivxhypotek1.pdf", a + "\tempsivxhypotek.pdf", 1)
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "tempsivxhypotek1.pdf", a + "tempsivxhypotek.pdf", 1)
             Else
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "\tempsivxhypotek1.pdf", a + "\tempsivxhypotek.pdf", 0)
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "tempsivxhypotek1.pdf", a + "tempsivxhypotek.pdf", 0)
             End If
-            Axwatermark.src = (a + "\tempsivxhypotek.pdf")
+            Axwatermark.src = (a + "tempsivxhypotek.pdf")
         End If
     End Sub
     ''' <summary>
@@ -146,6 +146,32 @@ Partial Public Class Form1
         End If
 
     End Sub
+#End Region
+#Region "Checks"
+    Private Function Check_As_PDF(ByVal File_Name As String) As Boolean
+        If Not File.Exists(File_Name) OrElse System.IO.Path.GetExtension(File_Name).ToLower <> ".pdf" Then
+            MsgBox("Please choose an existing PDF file!" & vbNewLine & File_Name, MsgBoxStyle.Critical)
+            Return False
+        End If
+        Return True
+    End Function
+
+    Private Function Check_As_Saveas(ByVal File_Name As String) As Boolean
+        If System.IO.Path.GetExtension(File_Name).ToLower <> ".pdf" OrElse Not Directory.Exists(System.IO.Path.GetDirectoryName(File_Name)) Then
+            MsgBox("Please choose a PDF file name in an existing folder to save as!" & vbNewLine & File_Name, MsgBoxStyle.Critical)
+            Return False
+        End If
+        Return True
+    End Function
+
+    Private Function Check_As_Image(ByVal File_Name As String) As Boolean
+        Dim ext As String = System.IO.Path.GetExtension(File_Name).ToLower
+        If Not File.Exists(File_Name) OrElse Array.IndexOf(New String() {".jpg", ".jpeg", ".png", ".bmp", ".gif", ".tif", ".tiff"}, ext) < 0 Then
+            MsgBox("Please choose an existing image file!" & vbNewLine & File_Name, MsgBoxStyle.Critical)
+            Return False
+        End If
+        Return True
+    End Function
 #End Region
 #Region "Link Click"
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)

@@ -1,0 +1,93 @@
+Imports System.Linq
+Imports System.Reflection
+
+''' <summary>
+''' Clicks the program's buttons and answers its modal windows as a person would: each message
+''' box is read into Messages and answered No where it asks (so no outside viewer is opened),
+''' else OK; each file dialog takes the next of the given paths, or is cancelled for Nothing.
+''' </summary>
+Module Person
+    Public Messages As New List(Of String)
+    Private answers As New Queue(Of String)
+
+    Sub New()
+        PdfSharp.Fonts.GlobalFontSettings.FontResolver = New Pdf.FcFontResolver
+    End Sub
+
+    Function MainWindow() As Pdf.Form1
+        Dim f As Pdf.Form1 = Pdf.My.MyProject.Forms.Form1
+        f.Show()
+        Return f
+    End Function
+
+    Function Click(ByVal target As Object, ByVal ParamArray paths() As String) As List(Of String)
+        Messages = New List(Of String)
+        answers = New Queue(Of String)(paths)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, AddressOf Answer
+        t.Start()
+        Try
+            target.PerformClick()
+        Finally
+            t.Dispose()
+        End Try
+        Return Messages
+    End Function
+
+    Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Select Case f.GetType().Name
+                Case "MessageBoxForm"
+                    Messages.Add(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                    Press(f, "No", "OK")
+                Case "DialogForm"
+                    Dim path As String = If(answers.Count > 0, answers.Dequeue(), Nothing)
+                    If path Is Nothing Then
+                        Press(f, "Cancel")
+                    Else
+                        f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox)).Text = path
+                        Press(f, "Save", "Open", "OK")
+                    End If
+            End Select
+        Next
+    End Sub
+
+    Private Sub Press(ByVal f As Form, ByVal ParamArray choices() As String)
+        Dim buttons = f.Controls.OfType(Of Button)()
+        buttons.First(Function(b) choices.Contains(b.Text) AndAlso b.Text = choices.First(Function(c) buttons.Any(Function(x) x.Text = c))).PerformClick()
+    End Sub
+
+    ''' <summary>A new PDF of the given number of pages, each page showing "Page N" as text.</summary>
+    Function NewPdf(ByVal pages As Integer, Optional ByVal name As String = Nothing) As String
+        Dim file As String = Path.Combine(Path.GetTempPath(), If(name, Guid.NewGuid().ToString("N") & ".pdf"))
+        Dim doc As New PdfSharp.Pdf.PdfDocument
+        For i As Integer = 1 To pages
+            Dim gfx = PdfSharp.Drawing.XGraphics.FromPdfPage(doc.AddPage())
+            gfx.DrawString("Page " & i, New PdfSharp.Drawing.XFont("Liberation Sans", 20), PdfSharp.Drawing.XBrushes.Black, 50, 100)
+        Next
+        doc.Save(file)
+        Return file
+    End Function
+
+    Function NewPath(ByVal extension As String) As String
+        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & extension)
+    End Function
+
+    ''' <summary>The text of each page of a PDF, through pdftotext.</summary>
+    Function PageTexts(ByVal file As String) As String()
+        Dim pages As New List(Of String)
+        For Each page In Run("pdftotext", """" & file & """ -").Split(ChrW(12))
+            If page.Trim() <> "" Then pages.Add(page.Trim())
+        Next
+        Return pages.ToArray()
+    End Function
+
+    Function Run(ByVal program As String, ByVal args As String) As String
+        Dim p As New Process
+        p.StartInfo = New ProcessStartInfo(program, args) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+        p.Start()
+        Dim out As String = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return out
+    End Function
+End Module
