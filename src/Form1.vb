@@ -21,7 +21,7 @@ Partial Public Class Form1
     Friend WithEvents Axwatermark As AxAcroPDFLib.AxAcroPDF
 
 #Region "Watermark Apply"
-    Private Sub cmdapplywatermark_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdapplywatermark_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdapplywatermark.Click
         ' The file in txtwatermarkinput is the document being watermarked. The PDF or image
         ' becomes the background or stamp layer.
         If Not Check_As_PDF(txtwatermarkinput.Text) Then Exit Sub
@@ -63,7 +63,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub cmdpdfpreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdpdfpreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdpdfpreview.Click
         ' The viewer is cleared first, so a failed check leaves it empty instead of showing an old
         ' preview.
         Axwatermark.src = ""
@@ -82,7 +82,7 @@ Partial Public Class Form1
         Axwatermark.src = (a + "tempsivxhypotek.pdf")
     End Sub
 
-    Private Sub cmdimagepreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdimagepreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdimagepreview.Click
         If Not Check_As_PDF(txtwatermarkinput.Text) Then Exit Sub
         If Not Check_As_Image(txtinputimage.Text) Then Exit Sub
         ' Copy file using FileInfo object.
@@ -126,7 +126,14 @@ Partial Public Class Form1
             f = " stamp " + comma + Back_Filename + comma
         End If
         Dim args As String = " " + comma + Source_Filename + comma + f + " output " + comma + Destination_Filename + comma
+        Run_Pdftk(args, "WaterMarking " + Source_Filename + "...")
+    End Sub
 
+    ''' <summary>
+    ''' Runs pdftk with args, shows Progress while it runs and returns its exit code, which is 0
+    ''' when it succeeded.
+    ''' </summary>
+    Private Function Run_Pdftk(ByVal args As String, ByVal caption As String) As Integer
         Dim p As New Process
         p.StartInfo.FileName = "pdftk.exe"
         ' dont_ask makes pdftk overwrite an existing output file without prompting. The window is
@@ -141,10 +148,57 @@ Partial Public Class Form1
             ' pid and pcaption must be set before ShowDialog because Progress reads them when it
             ' paints.
             pid = p.Id
-            pcaption = ("WaterMarking " + Source_Filename + "...")
+            pcaption = caption
             Progress.ShowDialog()
         End If
+        p.WaitForExit()
+        Return p.ExitCode
+    End Function
+#End Region
+#Region "Watermark Choose"
+    Private Sub cmdwatermarkbrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdwatermarkbrowse.Click
+        If Open_File("Pdf Files (*.pdf)|*.pdf", txtwatermarkinput) Then Axwatermark.src = txtwatermarkinput.Text
+    End Sub
 
+    Private Sub cmdbrowsepdf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbrowsepdf.Click
+        Open_File("Pdf Files (*.pdf)|*.pdf", txtinputpdf)
+    End Sub
+
+    Private Sub cmdbrowseimage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbrowseimage.Click
+        Open_File("Image Files (*.jpg;*.jpeg;*.png;*.bmp;*.gif;*.tif;*.tiff)|*.jpg;*.jpeg;*.png;*.bmp;*.gif;*.tif;*.tiff", txtinputimage)
+    End Sub
+
+    Private Sub cmdwatermarksaveas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdwatermarksaveas.Click
+        Save_File(txtsaveaswatermark)
+    End Sub
+
+    Private Sub rbwatermark_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbpdfwatermark.CheckedChanged, rbimagewatermark.CheckedChanged
+        gbpdfwatermark.Enabled = rbpdfwatermark.Checked
+        gbimagewatermark.Enabled = rbimagewatermark.Checked
+    End Sub
+
+    Private Sub rbtextwatermark_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtextwatermark.Click
+        If Not Check_As_PDF(txtwatermarkinput.Text) Then Exit Sub
+        WATERMARK.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Asks OpenFileDialog1 for a file of the filter's kind and puts it into Box; False when the
+    ''' dialog was cancelled.
+    ''' </summary>
+    Private Function Open_File(ByVal Filter As String, ByVal Box As TextBox) As Boolean
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Filter = Filter
+        If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Return False
+        Box.Text = OpenFileDialog1.FileName
+        Return True
+    End Function
+
+    ''' <summary>Asks SaveFileDialog1 for a PDF file to write and puts it into Box.</summary>
+    Private Sub Save_File(ByVal Box As TextBox)
+        SaveFileDialog1.FileName = ""
+        SaveFileDialog1.Filter = "Pdf Files (*.pdf)|*.pdf"
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then Box.Text = SaveFileDialog1.FileName
     End Sub
 #End Region
 #Region "Checks"

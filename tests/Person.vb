@@ -1,6 +1,8 @@
 Imports System.Linq
 Imports System.Reflection
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Clicks the program's buttons and answers its modal windows as a person would: each message
 ''' box is read into Messages and answered No where it asks (so no outside viewer is opened),
@@ -57,13 +59,13 @@ Module Person
         buttons.First(Function(b) choices.Contains(b.Text) AndAlso b.Text = choices.First(Function(c) buttons.Any(Function(x) x.Text = c))).PerformClick()
     End Sub
 
-    ''' <summary>A new PDF of the given number of pages, each page showing "Page N" as text.</summary>
+    ''' <summary>A new PDF of the given number of pages, page N showing "Page N" as text, lower on the page for a higher N.</summary>
     Function NewPdf(ByVal pages As Integer, Optional ByVal name As String = Nothing) As String
         Dim file As String = Path.Combine(Path.GetTempPath(), If(name, Guid.NewGuid().ToString("N") & ".pdf"))
         Dim doc As New PdfSharp.Pdf.PdfDocument
         For i As Integer = 1 To pages
             Dim gfx = PdfSharp.Drawing.XGraphics.FromPdfPage(doc.AddPage())
-            gfx.DrawString("Page " & i, New PdfSharp.Drawing.XFont("Liberation Sans", 20), PdfSharp.Drawing.XBrushes.Black, 50, 100)
+            gfx.DrawString("Page " & i, New PdfSharp.Drawing.XFont("Liberation Sans", 20), PdfSharp.Drawing.XBrushes.Black, 50, 50 + 30 * i)
         Next
         doc.Save(file)
         Return file
