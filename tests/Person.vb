@@ -5,13 +5,12 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Clicks the program's buttons and answers its modal windows as a person would: each message
-''' box is read into Messages and answered No where it asks (so no outside viewer is opened),
-''' else OK; each file dialog takes the next of the given paths, or is cancelled for Nothing.
+''' box is read into the list that Click returns and answered No where it asks (so no outside
+''' viewer is opened), else OK; each file dialog takes the next answer as its path, or is
+''' cancelled for Nothing or when none is left; another modal window is handed to the next
+''' answer where that is an Action(Of Form).
 ''' </summary>
 Module Person
-    Public Messages As New List(Of String)
-    Private answers As New Queue(Of String)
-
     Sub New()
         PdfSharp.Fonts.GlobalFontSettings.FontResolver = New Pdf.FcFontResolver
     End Sub
@@ -22,33 +21,38 @@ Module Person
         Return f
     End Function
 
-    Function Click(ByVal target As Object, ByVal ParamArray paths() As String) As List(Of String)
-        Messages = New List(Of String)
-        answers = New Queue(Of String)(paths)
+    Function Click(ByVal target As Object, ByVal ParamArray answers() As Object) As List(Of String)
+        Dim said As New List(Of String)
+        Dim queue As New Queue(Of Object)(answers)
         Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, AddressOf Answer
+        AddHandler t.Tick, Sub() Answer(t, queue, said)
         t.Start()
         Try
             target.PerformClick()
         Finally
             t.Dispose()
         End Try
-        Return Messages
+        Return said
     End Function
 
-    Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Answer(ByVal t As Timer, ByVal queue As Queue(Of Object), ByVal said As List(Of String))
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             Select Case f.GetType().Name
                 Case "MessageBoxForm"
-                    Messages.Add(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                    said.Add(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
                     Press(f, "No", "OK")
                 Case "DialogForm"
-                    Dim path As String = If(answers.Count > 0, answers.Dequeue(), Nothing)
+                    Dim path As String = If(queue.Count > 0, queue.Dequeue(), Nothing)
                     If path Is Nothing Then
                         Press(f, "Cancel")
                     Else
                         f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox)).Text = path
                         Press(f, "Save", "Open", "OK")
+                    End If
+                Case Else
+                    If f.Modal AndAlso queue.Count > 0 AndAlso TypeOf queue.Peek() Is Action(Of Form) Then
+                        t.Stop()
+                        CType(queue.Dequeue(), Action(Of Form))(f)
                     End If
             End Select
         Next
@@ -75,10 +79,10 @@ Module Person
         Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & extension)
     End Function
 
-    ''' <summary>The text of each page of a PDF, through pdftotext.</summary>
+    ''' <summary>The text of each page of a PDF in the order it is drawn, through pdftotext -raw.</summary>
     Function PageTexts(ByVal file As String) As String()
         Dim pages As New List(Of String)
-        For Each page In Run("pdftotext", """" & file & """ -").Split(ChrW(12))
+        For Each page In Run("pdftotext", "-raw """ & file & """ -").Split(ChrW(12))
             If page.Trim() <> "" Then pages.Add(page.Trim())
         Next
         Return pages.ToArray()
