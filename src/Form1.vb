@@ -201,6 +201,90 @@ Partial Public Class Form1
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then Box.Text = SaveFileDialog1.FileName
     End Sub
 #End Region
+#Region "Split"
+    Private Sub cmdbrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbrowse.Click
+        If Not Open_File("Pdf Files (*.pdf)|*.pdf", txtinput) Then Exit Sub
+        wbsplit.Navigate(txtinput.Text)
+        cbbasefilename.Enabled = True
+        cbbasefilename_CheckedChanged(sender, e)
+    End Sub
+
+    Private Sub rbmethod_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbmethod1.CheckedChanged, rbmethod2.CheckedChanged
+        txtmethod1.Enabled = rbmethod1.Checked
+        txtmethod2.Enabled = rbmethod2.Checked
+    End Sub
+
+    Private Sub rbdestination_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbsameassource.CheckedChanged, rbchoose.CheckedChanged
+        txtchoosen.Enabled = rbchoose.Checked
+        cmdchoose.Enabled = rbchoose.Checked
+    End Sub
+
+    Private Sub cmdchoose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdchoose.Click
+        If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then txtchoosen.Text = FolderBrowserDialog1.SelectedPath
+    End Sub
+
+    Private Sub cbbasefilename_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbbasefilename.CheckedChanged
+        If cbbasefilename.Checked Then txtoutputfilename.Text = System.IO.Path.GetFileNameWithoutExtension(txtinput.Text)
+    End Sub
+
+    Private Sub cmdsplit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsplit.Click
+        If Not Check_As_PDF(txtinput.Text) Then Exit Sub
+        ' Each part is a list of pdftk page ranges separated by spaces, such as "3 4 5" or "6-10".
+        Dim parts As New List(Of String)
+        If rbmethod1.Checked Then
+            Dim size As Integer
+            If Not Integer.TryParse(txtmethod1.Text, size) OrElse size < 1 Then
+                MsgBox("Please enter the number of pages for each file!", MsgBoxStyle.Critical)
+                Exit Sub
+            End If
+            Dim total As Integer = Page_Count(txtinput.Text)
+            For first As Integer = 1 To total Step size
+                parts.Add(first & "-" & Math.Min(first + size - 1, total))
+            Next
+        ElseIf rbmethod2.Checked Then
+            ' "3,4,5; 6-10; 15" gives the parts "3 4 5", "6-10" and "15".
+            For Each group As String In txtmethod2.Text.Split(";"c)
+                If group.Trim() <> "" Then parts.Add(group.Replace(",", " ").Trim())
+            Next
+            If parts.Count = 0 Then
+                MsgBox("Please enter the page range!", MsgBoxStyle.Critical)
+                Exit Sub
+            End If
+        Else
+            MsgBox("Please select a split method!", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+        Dim folder As String = txtchoosen.Text
+        If rbsameassource.Checked Then folder = System.IO.Path.GetDirectoryName(txtinput.Text)
+        If Not (rbsameassource.Checked Or rbchoose.Checked) OrElse Not Directory.Exists(folder) Then
+            MsgBox("Please select the destination folder!", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+        If txtoutputfilename.Text.Trim() = "" Then
+            MsgBox("Please enter the base file name!", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+        Dim comma As String = Chr(34)
+        For i As Integer = 0 To parts.Count - 1
+            Dim part As String = System.IO.Path.Combine(folder, txtoutputfilename.Text.Trim() & "_" & (i + 1) & ".pdf")
+            If Run_Pdftk(" " + comma + txtinput.Text + comma + " cat " + parts(i) + " output " + comma + part + comma, "Splitting " + txtinput.Text + "...") <> 0 Then
+                MsgBox("Could not write " & part & "!" & vbNewLine & "Please check the page range.", MsgBoxStyle.Critical)
+                Exit Sub
+            End If
+        Next
+        MsgBox("Successfully the given file is split into " & parts.Count & " files!", MsgBoxStyle.Information)
+    End Sub
+
+    ''' <summary>Counts the pages of a PDF through pdftk's dump_data; 0 when pdftk can't read it.</summary>
+    Private Function Page_Count(ByVal File_Name As String) As Integer
+        Dim dump As String = System.IO.Path.GetTempPath() & "temp1.txt"
+        If Run_Pdftk(" " + Chr(34) + File_Name + Chr(34) + " dump_data output " + Chr(34) + dump + Chr(34), "Validate the user input...") <> 0 Then Return 0
+        For Each line As String In File.ReadAllLines(dump)
+            If line.StartsWith("NumberOfPages: ") Then Return CInt(line.Substring(15))
+        Next
+        Return 0
+    End Function
+#End Region
 #Region "Checks"
     Private Function Check_As_PDF(ByVal File_Name As String) As Boolean
         If Not File.Exists(File_Name) OrElse System.IO.Path.GetExtension(File_Name).ToLower <> ".pdf" Then
