@@ -169,7 +169,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdwatermarksaveas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdwatermarksaveas.Click
-        Save_File(txtsaveaswatermark)
+        If Save_File() Then txtsaveaswatermark.Text = SaveFileDialog1.FileName
     End Sub
 
     Private Sub rbwatermark_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbpdfwatermark.CheckedChanged, rbimagewatermark.CheckedChanged
@@ -194,12 +194,12 @@ Partial Public Class Form1
         Return True
     End Function
 
-    ''' <summary>Asks SaveFileDialog1 for a PDF file to write and puts it into Box.</summary>
-    Private Sub Save_File(ByVal Box As TextBox)
+    ''' <summary>Asks SaveFileDialog1 for a PDF file to write; False when the dialog was cancelled.</summary>
+    Private Function Save_File() As Boolean
         SaveFileDialog1.FileName = ""
         SaveFileDialog1.Filter = "Pdf Files (*.pdf)|*.pdf"
-        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then Box.Text = SaveFileDialog1.FileName
-    End Sub
+        Return SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK
+    End Function
 #End Region
 #Region "Split"
     Private Sub cmdbrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbrowse.Click
@@ -284,6 +284,169 @@ Partial Public Class Form1
         Next
         Return 0
     End Function
+#End Region
+#Region "Merge"
+    Private previndex As Integer
+    Private t() As String
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ListView1.FullRowSelect = True
+        ListView1.View = View.Details
+        ListView1.Columns.Clear()
+        ListView1.Columns.Add("File Name", 225)
+        ListView1.Columns.Add("Page Count", 100)
+        ' -1 means no row is current; rballpages_Click checks this before writing.
+        previndex = -1
+    End Sub
+
+    Private Sub ListView1_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListView1.DragEnter
+        ' Without an effect other than None the DragDrop event never fires.
+        e.Effect = DragDropEffects.Move
+    End Sub
+
+    Private Sub ListView1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListView1.DragDrop
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then Add_Files(e.Data.GetData(DataFormats.FileDrop))
+    End Sub
+
+    Private Sub cmdaddfile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdaddfile.Click
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Filter = "Pdf Files (*.pdf)|*.pdf"
+        OpenFileDialog1.Multiselect = True
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then Add_Files(OpenFileDialog1.FileNames)
+        OpenFileDialog1.Multiselect = False
+    End Sub
+
+    ''' <summary>
+    ''' Adds each PDF to the list with all its pages, and refuses a file of another kind. Column 1
+    ''' is "(range)/total", "(1-12)/12" for a 12-page file; column 2 holds "0" for all pages and
+    ''' "1" for a range.
+    ''' </summary>
+    Private Sub Add_Files(ByVal fileArray() As String)
+        For Each file As String In fileArray
+            If System.IO.Path.GetExtension(file).ToLower = ".pdf" Then
+                n = Page_Count(file)
+                Dim filelistitem As New ListViewItem(file)
+                filelistitem.SubItems.Add("(1-" + n.ToString + ")/" + n.ToString)
+                filelistitem.SubItems.Add("0")
+                ListView1.Items.Add(filelistitem)
+                ' Points the options panel at the file just added.
+                Show_Item(filelistitem.Index)
+            Else
+                MsgBox(System.IO.Path.GetExtension(file) + " is not allowed" + vbNewLine + vbNewLine + vbNewLine + "Please Drag and drop PDF files alone!", MsgBoxStyle.Critical)
+            End If
+        Next
+    End Sub
+
+    Private Sub ListView1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.SelectedIndexChanged
+        If ListView1.SelectedItems.Count > 0 Then Show_Item(ListView1.SelectedItems(0).Index)
+    End Sub
+
+    ''' <summary>Fills Advanced Options with the row's file name, total pages and page choice.</summary>
+    Private Sub Show_Item(ByVal index As Integer)
+        previndex = index
+        Dim item As ListViewItem = ListView1.Items(index)
+        gbadvancedoption.Enabled = True
+        txtfilename.Text = item.Text
+        ' t(0) is the bracketed range and t(1) the total; the option handlers rebuild column 1
+        ' from t(1).
+        t = item.SubItems(1).Text.Split("/")
+        txttotalpages.Text = "Total Pages : " + t(1)
+        If item.SubItems(2).Text = "0" Then
+            txtmergerange.Clear()
+            txtmergerange.Enabled = False
+            rballpages.Checked = True
+        Else
+            txtmergerange.Text = t(0).Trim("("c, ")"c)
+            rbpagerange.Checked = True
+            txtmergerange.Enabled = True
+        End If
+        WebBrowser2.Navigate(item.Text)
+    End Sub
+
+    Private Sub txtmergerange_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtmergerange.TextChanged
+        ' An empty box leaves the stored range unchanged.
+        If txtmergerange.Text = "" Then Exit Sub
+        ListView1.Items.Item(previndex).SubItems(1).Text = "(" + txtmergerange.Text + ")" + "/" + t(1)
+        ListView1.Items.Item(previndex).SubItems(2).Text = "1"
+    End Sub
+
+    Private Sub rballpages_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rballpages.Click
+        txtmergerange.Clear()
+        txtmergerange.Enabled = False
+        If previndex > -1 Then
+            ListView1.Items.Item(previndex).SubItems(1).Text = "(1-" + t(1) + ")" + "/" + t(1)
+            ListView1.Items.Item(previndex).SubItems(2).Text = "0"
+        End If
+    End Sub
+
+    Private Sub rbpagerange_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbpagerange.Click
+        txtmergerange.Enabled = True
+    End Sub
+
+    Private Sub cmdremove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdremove.Click
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
+        ListView1.SelectedItems(0).Remove()
+        No_Item()
+    End Sub
+
+    Private Sub cmdremoveall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdremoveall.Click
+        ListView1.Items.Clear()
+        No_Item()
+    End Sub
+
+    ''' <summary>Advanced Options waits for a row to be chosen again.</summary>
+    Private Sub No_Item()
+        previndex = -1
+        gbadvancedoption.Enabled = False
+    End Sub
+
+    Private Sub cmdmoveup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdmoveup.Click
+        Move_Item(-1)
+    End Sub
+
+    Private Sub cmdmovedown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdmovedown.Click
+        Move_Item(1)
+    End Sub
+
+    ''' <summary>Moves the selected row by offset places, and keeps it selected.</summary>
+    Private Sub Move_Item(ByVal offset As Integer)
+        If ListView1.SelectedItems.Count = 0 Then Exit Sub
+        Dim item As ListViewItem = ListView1.SelectedItems(0)
+        Dim index As Integer = item.Index + offset
+        If index < 0 Or index >= ListView1.Items.Count Then Exit Sub
+        item.Remove()
+        ListView1.Items.Insert(index, item)
+        item.Selected = True
+    End Sub
+
+    Private Sub cmdmerge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdmerge.Click
+        If ListView1.Items.Count = 0 Then
+            MsgBox("Please add the PDF files to merge!", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+        If Not Save_File() Then Exit Sub
+        ' Each file gets a pdftk handle, AA for the first and AB for the next; a range such as
+        ' "(3,4,5-10)" becomes "AA3 AA4 AA5-10".
+        Dim comma As String = Chr(34)
+        Dim inputs As String = ""
+        Dim pages As String = ""
+        For Each item As ListViewItem In ListView1.Items
+            Dim handle As String = Chr(65 + item.Index \ 26) & Chr(65 + item.Index Mod 26)
+            inputs += " " + handle + "=" + comma + item.Text + comma
+            If item.SubItems(2).Text = "0" Then
+                pages += " " + handle
+            Else
+                For Each range As String In item.SubItems(1).Text.Split("/")(0).Trim("("c, ")"c).Split(","c)
+                    If range.Trim() <> "" Then pages += " " + handle + range.Trim()
+                Next
+            End If
+        Next
+        If Run_Pdftk(inputs + " cat" + pages + " output " + comma + SaveFileDialog1.FileName + comma, "Merging " + SaveFileDialog1.FileName + "...") <> 0 Then
+            MsgBox("Could not merge the files!" & vbNewLine & "Please check the page ranges.", MsgBoxStyle.Critical)
+        Else
+            MsgBox("Successfully the given files are merged!", MsgBoxStyle.Information)
+        End If
+    End Sub
 #End Region
 #Region "Checks"
     Private Function Check_As_PDF(ByVal File_Name As String) As Boolean

@@ -21,6 +21,7 @@ Module Person
         Return f
     End Function
 
+    ''' <summary>Clicks target, a button or menu item, or does target, an Action.</summary>
     Function Click(ByVal target As Object, ByVal ParamArray answers() As Object) As List(Of String)
         Dim said As New List(Of String)
         Dim queue As New Queue(Of Object)(answers)
@@ -28,7 +29,7 @@ Module Person
         AddHandler t.Tick, Sub() Answer(t, queue, said)
         t.Start()
         Try
-            target.PerformClick()
+            If TypeOf target Is Action Then CType(target, Action)() Else target.PerformClick()
         Finally
             t.Dispose()
         End Try
