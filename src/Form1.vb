@@ -448,6 +448,57 @@ Partial Public Class Form1
         End If
     End Sub
 #End Region
+#Region "Encrypt and Decrypt"
+    Private Sub cmdbrowseencrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbrowseencrypt.Click
+        If Open_File("Pdf Files (*.pdf)|*.pdf", txtinputencrypt) Then wbencrypt.Navigate(txtinputencrypt.Text)
+    End Sub
+
+    Private Sub cmdsaveencrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsaveencrypt.Click
+        If Save_File() Then txtsaveasencrypt.Text = SaveFileDialog1.FileName
+    End Sub
+
+    Private Sub cmdencrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdencrypt.Click
+        If Not Check_As_PDF(txtinputencrypt.Text) Then Exit Sub
+        If Not Check_As_Saveas(txtsaveasencrypt.Text) Then Exit Sub
+        If txtownerpassencrypt.Text = "" And txtuserpassencrypt.Text = "" Then
+            MsgBox("Please enter the owner password or the user password!", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+        Dim comma As String = Chr(34)
+        Dim args As String = " " + comma + txtinputencrypt.Text + comma + " output " + comma + txtsaveasencrypt.Text + comma
+        If rb40bit.Checked Then args += " encrypt_40bit" Else args += " encrypt_128bit"
+        If txtownerpassencrypt.Text <> "" Then args += " owner_pw " + comma + txtownerpassencrypt.Text + comma
+        If txtuserpassencrypt.Text <> "" Then args += " user_pw " + comma + txtuserpassencrypt.Text + comma
+        If Run_Pdftk(args, "Encrypting " + txtinputencrypt.Text + "...") <> 0 Then
+            MsgBox("Could not encrypt " & txtinputencrypt.Text & "!", MsgBoxStyle.Critical)
+        Else
+            MsgBox("Successfully the given file is encrypted!", MsgBoxStyle.Information)
+        End If
+    End Sub
+
+    Private Sub cmdbrowsedecrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdbrowsedecrypt.Click
+        If Open_File("Pdf Files (*.pdf)|*.pdf", txtinputdecrypt) Then wbdecrypt.Navigate(txtinputdecrypt.Text)
+    End Sub
+
+    Private Sub cmdsaveasdecrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsaveasdecrypt.Click
+        If Save_File() Then txtsaveasdecrypt.Text = SaveFileDialog1.FileName
+    End Sub
+
+    Private Sub cmddecrypt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddecrypt.Click
+        If Not Check_As_PDF(txtinputdecrypt.Text) Then Exit Sub
+        If Not Check_As_Saveas(txtsaveasdecrypt.Text) Then Exit Sub
+        ' pdftk opens the file with the owner password, or with the user password where the file
+        ' has no owner password, and writes the copy without encryption.
+        Dim comma As String = Chr(34)
+        Dim args As String = " " + comma + txtinputdecrypt.Text + comma
+        If txtownerpassdecrypt.Text <> "" Then args += " input_pw " + comma + txtownerpassdecrypt.Text + comma
+        If Run_Pdftk(args + " output " + comma + txtsaveasdecrypt.Text + comma, "Decrypting " + txtinputdecrypt.Text + "...") <> 0 Then
+            MsgBox("The password is wrong, or the file could not be read!" & vbNewLine & "Please enter the owner password, or the user password if it has no owner password.", MsgBoxStyle.Critical)
+        Else
+            MsgBox("Successfully the given file is decrypted!", MsgBoxStyle.Information)
+        End If
+    End Sub
+#End Region
 #Region "Checks"
     Private Function Check_As_PDF(ByVal File_Name As String) As Boolean
         If Not File.Exists(File_Name) OrElse System.IO.Path.GetExtension(File_Name).ToLower <> ".pdf" Then
