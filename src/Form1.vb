@@ -525,8 +525,41 @@ Partial Public Class Form1
         Return True
     End Function
 #End Region
+#Region "Menus"
+    Private Sub SplitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SplitToolStripMenuItem.Click
+        TabControl1.SelectedTab = TabPage1
+    End Sub
+
+    Private Sub MergeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MergeToolStripMenuItem.Click
+        TabControl1.SelectedTab = TabPage2
+    End Sub
+
+    Private Sub EncryptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncryptToolStripMenuItem.Click
+        TabControl1.SelectedTab = TabPage5
+    End Sub
+
+    Private Sub DecryptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecryptToolStripMenuItem.Click
+        TabControl1.SelectedTab = TabPage7
+    End Sub
+
+    Private Sub WaterMarkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WaterMarkToolStripMenuItem.Click
+        TabControl1.SelectedTab = TabPage9
+    End Sub
+
+    Private Sub Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, cmdexit.Click, cmdmergeexit.Click, cmdexitencrypt.Click, cmdexitdecrypt.Click, cmdwatermarkexit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
+        LinkLabel1_LinkClicked(sender, Nothing)
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MsgBox(Label24.Text & vbNewLine & Label25.Text & vbNewLine & Label26.Text, MsgBoxStyle.Information, "About")
+    End Sub
+#End Region
 #Region "Link Click"
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
 
         Dim a As String
         Dim ic As String
@@ -535,7 +568,7 @@ Partial Public Class Form1
         Call Shell(a, AppWinStyle.MinimizedFocus)
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
         Dim a As String
         Dim ic As String
