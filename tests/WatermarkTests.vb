@@ -15,12 +15,16 @@ Public Class WatermarkTests
         Click(f.cmdbrowsepdf, NewPdf(1))
         Click(f.cmdwatermarksaveas, output)
         Dim said = Click(f.cmdapplywatermark)
-        f.Close()
         Assert.Contains("Successfully the given file is WaterMarked!", said(0))
-        Dim pages = PageTexts(output)
-        Assert.Equal(2, pages.Length)
-        Assert.Contains("Page 1", pages(1))
-        Assert.Contains("Page 2", pages(1))
+        Click(f.cmdpdfpreview)
+        f.Close()
+        Assert.Equal(Path.GetTempPath() & "tempsivxhypotek.pdf", f.Axwatermark.src)
+        For Each file In {output, f.Axwatermark.src}
+            Dim pages = PageTexts(file)
+            Assert.Equal(2, pages.Length)
+            Assert.Contains("Page 1", pages(1))
+            Assert.Contains("Page 2", pages(1))
+        Next
     End Sub
 
     <Fact>
@@ -57,6 +61,10 @@ Public Class WatermarkTests
         f.txtwatermarkinput.Text = NewPdf(2)
         f.txtsaveaswatermark.Text = ""
         Assert.Contains("Please choose a PDF file name in an existing folder", Click(f.cmdapplywatermark)(0))
+        f.txtsaveaswatermark.Text = output
+        Click(f.rbimagewatermark)
+        f.txtinputimage.Text = f.txtinputpdf.Text
+        Assert.Contains("Please choose an existing image file!", Click(f.cmdapplywatermark)(0))
         f.Close()
         Assert.False(File.Exists(output))
     End Sub
