@@ -183,14 +183,14 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Asks OpenFileDialog1 for a file of the filter's kind and puts it into Box; False when the
-    ''' dialog was cancelled.
+    ''' Asks OpenFileDialog1 for a file of the filter's kind and puts it into Box, where one is
+    ''' given; False when the dialog was cancelled.
     ''' </summary>
-    Private Function Open_File(ByVal Filter As String, ByVal Box As TextBox) As Boolean
+    Private Function Open_File(ByVal Filter As String, Optional ByVal Box As TextBox = Nothing) As Boolean
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Filter = Filter
         If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Return False
-        Box.Text = OpenFileDialog1.FileName
+        If Box IsNot Nothing Then Box.Text = OpenFileDialog1.FileName
         Return True
     End Function
 
@@ -309,10 +309,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdaddfile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdaddfile.Click
-        OpenFileDialog1.FileName = ""
-        OpenFileDialog1.Filter = "Pdf Files (*.pdf)|*.pdf"
         OpenFileDialog1.Multiselect = True
-        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then Add_Files(OpenFileDialog1.FileNames)
+        If Open_File("Pdf Files (*.pdf)|*.pdf") Then Add_Files(OpenFileDialog1.FileNames)
         OpenFileDialog1.Multiselect = False
     End Sub
 
