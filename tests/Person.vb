@@ -61,7 +61,8 @@ Module Person
 
     Private Sub Press(ByVal f As Form, ByVal ParamArray choices() As String)
         Dim buttons = f.Controls.OfType(Of Button)()
-        buttons.First(Function(b) choices.Contains(b.Text) AndAlso b.Text = choices.First(Function(c) buttons.Any(Function(x) x.Text = c))).PerformClick()
+        Dim choice As String = choices.First(Function(c) buttons.Any(Function(b) b.Text = c))
+        buttons.First(Function(b) b.Text = choice).PerformClick()
     End Sub
 
     ''' <summary>A new PDF of the given number of pages, page N showing "Page N" as text, lower on the page for a higher N.</summary>
