@@ -1,5 +1,5 @@
-' Stand-in for the font access that PDFsharp does through GDI on Windows, which Mono lacks
-' (New XFont fails with EntryPointNotFoundException: GetDC). It finds the font file for a
+' Stand-in for the font access that PDFsharp does through Windows' fonts folder, which this
+' machine lacks (New XFont fails with "No appropriate font found"). It finds the font file for a
 ' family and style through fontconfig (fc-match) and is set as PDFsharp's font resolver when
 ' the program starts.
 Imports PdfSharp.Fonts

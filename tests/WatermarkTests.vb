@@ -31,7 +31,7 @@ Public Class WatermarkTests
     Public Sub ImageLayerIsStampedOnEveryPage()
         Dim f = WatermarkTab()
         Dim image = NewPath(".png")
-        Using bm As New System.Drawing.Bitmap(40, 30, System.Drawing.Imaging.PixelFormat.Format24bppRgb)
+        Using bm As New System.Drawing.Bitmap(40, 30, System.Drawing.Imaging.PixelFormat.Format8bppIndexed)
             bm.Save(image, System.Drawing.Imaging.ImageFormat.Png)
         End Using
         Dim output = NewPath(".pdf")
