@@ -22,7 +22,9 @@ Public Class Progress
             flag = 1
             Me.Close()
         Catch ex As Exception
-
+            ' The process is no longer found once it has exited, so the dialog closes as well.
+            flag = 1
+            Me.Close()
         End Try
     End Sub
 
