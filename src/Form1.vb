@@ -31,9 +31,9 @@ Partial Public Class Form1
             If Not Check_As_PDF(txtinputpdf.Text) Then Exit Sub
             If rbAppbackpdf.Checked = True Then
                 ' 1 puts the layer behind each page and 0 puts it over each page.
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, 1)
+                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, 1) Then Exit Sub
             Else
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, 0)
+                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, 0) Then Exit Sub
             End If
             Dim a As MsgBoxResult
             a = MsgBox("Successfully the given file is WaterMarked!" & vbNewLine & vbNewLine & "Do you want open?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
@@ -50,9 +50,9 @@ Partial Public Class Form1
             ' The same temp name is reused on every run.
             WATERMARK.Create_PDF_From_Image(txtinputimage.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf")
             If rbAppbackimage.Checked = True Then
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, 1)
+                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, 1) Then Exit Sub
             Else
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, 0)
+                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, 0) Then Exit Sub
             End If
             Dim b As MsgBoxResult
             b = MsgBox("Successfully the given file is WaterMarked!" & vbNewLine & vbNewLine & "Do you want open?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
@@ -102,7 +102,7 @@ Partial Public Class Form1
             Axwatermark.src = (a + "tempsivxhypotek.pdf")
         Else
             MsgBox("Wait for some time!", MsgBoxStyle.OkOnly)
-            If rbAppbackpdf.Checked = True Then
+            If rbAppbackimage.Checked = True Then
                 Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "tempsivxhypotek1.pdf", a + "tempsivxhypotek.pdf", 1)
             Else
                 Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "tempsivxhypotek1.pdf", a + "tempsivxhypotek.pdf", 0)
@@ -113,9 +113,9 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs pdftk on Source_Filename and writes Destination_Filename with Back_Filename laid behind
     ''' every page when bool is True, or over every page when False. Callers pass 1 or 0, which
-    ''' convert to True or False.
+    ''' convert to True or False. False, after a message, when pdftk failed.
     ''' </summary>
-    Private Sub Apply_PDF_As_Background_Or_Stamp(ByVal Source_Filename As String, ByVal Back_Filename As String, ByVal Destination_Filename As String, ByVal bool As Boolean)
+    Private Function Apply_PDF_As_Background_Or_Stamp(ByVal Source_Filename As String, ByVal Back_Filename As String, ByVal Destination_Filename As String, ByVal bool As Boolean) As Boolean
         ' Chr(34) is a double quote. Each path is quoted so that spaces in a path do not split it
         ' into several pdftk arguments.
         Dim comma As String = Chr(34)
@@ -126,8 +126,12 @@ Partial Public Class Form1
             f = " stamp " + comma + Back_Filename + comma
         End If
         Dim args As String = " " + comma + Source_Filename + comma + f + " output " + comma + Destination_Filename + comma
-        Run_Pdftk(args, "WaterMarking " + Source_Filename + "...")
-    End Sub
+        If Run_Pdftk(args, "WaterMarking " + Source_Filename + "...") <> 0 Then
+            MsgBox("Could not watermark " & Source_Filename & "!", MsgBoxStyle.Critical)
+            Return False
+        End If
+        Return True
+    End Function
 
     ''' <summary>
     ''' Runs pdftk with args, shows Progress while it runs and returns its exit code, which is 0
@@ -152,7 +156,8 @@ Partial Public Class Form1
             Progress.ShowDialog()
         End If
         p.WaitForExit()
-        Return p.ExitCode
+        Run_Pdftk = p.ExitCode
+        p.Dispose()
     End Function
 #End Region
 #Region "Watermark Choose"

@@ -58,6 +58,9 @@ Public Class WatermarkTests
         f.txtwatermarkinput.Text = NewPath(".txt")
         File.WriteAllText(f.txtwatermarkinput.Text, "not a pdf")
         Assert.Contains("Please choose an existing PDF file!", Click(f.cmdapplywatermark)(0))
+        f.txtwatermarkinput.Text = NewPath(".pdf")
+        File.WriteAllText(f.txtwatermarkinput.Text, "not a pdf")
+        Assert.Equal({"Could not watermark " & f.txtwatermarkinput.Text & "!"}, Click(f.cmdapplywatermark))
         f.txtwatermarkinput.Text = NewPdf(2)
         f.txtsaveaswatermark.Text = ""
         Assert.Contains("Please choose a PDF file name in an existing folder", Click(f.cmdapplywatermark)(0))
