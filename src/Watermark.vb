@@ -95,20 +95,28 @@ Public Class WATERMARK
     End Sub
 
     Private Sub tsfontname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsfontname.TextChanged
-        fn_fam = New FontFamily(tsfontname.Text)
+        ' A partly typed or unknown name keeps the last valid family.
+        Try
+            fn_fam = New FontFamily(tsfontname.Text)
+        Catch ex As ArgumentException
+        End Try
         ' If the size text is not numeric, the last valid size is kept.
         If IsNumeric(tsfontsize.Text.ToString) = True Then
-            fn_size = Convert.ToInt32(tsfontsize.Text)
+            fn_size = CInt(tsfontsize.Text)
         End If
         SetSelectionFont()
     End Sub
 
     Private Sub tsfontsize_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsfontsize.TextChanged
 
-        fn_fam = New FontFamily(tsfontname.Text)
+        ' A partly typed or unknown name keeps the last valid family.
+        Try
+            fn_fam = New FontFamily(tsfontname.Text)
+        Catch ex As ArgumentException
+        End Try
         ' If the size text is not numeric, the last valid size is kept.
         If IsNumeric(tsfontsize.Text.ToString) = True Then
-            fn_size = Convert.ToInt32(tsfontsize.Text)
+            fn_size = CInt(tsfontsize.Text)
         End If
         SetSelectionFont()
     End Sub
@@ -148,16 +156,22 @@ Public Class WATERMARK
         ' Unload the viewer before the watermarked file is written.
         AxAcroPDF1.src = ""
         Dim infs As New FileInfo(Form1.txtwatermarkinput.Text)
-        ' The input is copied to the destination first, and the watermark is then written into
-        ' that copy in place.
-        infs.CopyTo(FILE, True)
-        If rbsolidpath.Checked Then
-            WaterMark_Solid(FILE, txtwatermark.Text, txtwatermark.Font.Name, txtwatermark.Font.Style, txtwatermark.Font.Size, txtwatermark.ForeColor.ToArgb)
-        ElseIf rboutlinepath.Checked Then
-            WaterMark_OutLine(FILE, txtwatermark.Text, txtwatermark.Font.Name, txtwatermark.Font.Style, txtwatermark.Font.Size, txtwatermark.ForeColor.ToArgb)
-        Else
-            WaterMark_Transparent(FILE, txtwatermark.Text, txtwatermark.Font.Name, txtwatermark.Font.Style, txtwatermark.Font.Size, txtwatermark.ForeColor.ToArgb)
-        End If
+        Try
+            ' The input is copied to the destination first, and the watermark is then written into
+            ' that copy in place. Saved onto the input itself, it is watermarked in place, as a copy
+            ' onto itself would empty it.
+            If New FileInfo(FILE).FullName <> infs.FullName Then infs.CopyTo(FILE, True)
+            If rbsolidpath.Checked Then
+                WaterMark_Solid(FILE, txtwatermark.Text, txtwatermark.Font.Name, txtwatermark.Font.Style, txtwatermark.Font.Size, txtwatermark.ForeColor.ToArgb)
+            ElseIf rboutlinepath.Checked Then
+                WaterMark_OutLine(FILE, txtwatermark.Text, txtwatermark.Font.Name, txtwatermark.Font.Style, txtwatermark.Font.Size, txtwatermark.ForeColor.ToArgb)
+            Else
+                WaterMark_Transparent(FILE, txtwatermark.Text, txtwatermark.Font.Name, txtwatermark.Font.Style, txtwatermark.Font.Size, txtwatermark.ForeColor.ToArgb)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
 
         msgres = MsgBox("Do you want to open newly WaterMarked PDF?", MsgBoxStyle.YesNo)
         If msgres = MsgBoxResult.Yes Then
@@ -286,9 +300,9 @@ Public Class WATERMARK
             Dim Path As XGraphicsPath = New XGraphicsPath
             Path.AddString(Message, font.FontFamily, Font_Style, fontsize, New XPoint((page.Width.Value - strsize.Width) / 2, (page.Height.Value - strsize.Height) / 2), XStringFormat.Default)
 
-            ' The ARGB value arrives as a decimal string. Adding 10 changes its low (blue) byte,
-            ' so black, -16777216, becomes -16777206.
-            Dim ThePen As XPen = New XPen(XColor.FromArgb(Convert.ToInt32(Font_Color) + 10), 0.5)
+            ' The ARGB value arrives as a decimal string. Adding up to 10 changes only its low (blue)
+            ' byte, which stops at 255, so black, -16777216, becomes -16777206 and white stays white.
+            Dim ThePen As XPen = New XPen(XColor.FromArgb(Convert.ToInt32(Font_Color) + Math.Min(10, 255 - (Convert.ToInt32(Font_Color) And 255))), 0.5)
             ' The fill colour is fixed and does not follow the chosen colour. Alpha 50 of 255 is
             ' about 20% opaque. Only the pen uses the user's colour.
             Dim drawingBrush As XBrush = New XSolidBrush(XColor.FromArgb(50, 106, 90, 205))
@@ -318,6 +332,8 @@ Public Class WATERMARK
 
             document.Save(Destination) 'Save document
             document.Close()
+            gfx.Dispose()
+            img.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message)
