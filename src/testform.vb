@@ -10,6 +10,9 @@ Public Class testform
 
         ' Clear also removes the columns, so they are added again.
         ListView1.Clear()
+        ' No item is current any more, so the options panel waits for a new one.
+        previndex = -1
+        gbadvancedoption.Enabled = False
         'columns definition of the listview1
         ListView1.Columns.Add("File Name", 225)
         ListView1.Columns.Add("Page Count", 100)
@@ -86,8 +89,7 @@ Public Class testform
                 filelistitem = New ListViewItem
                 filelistitem.Text = fileArray(i)
 
-                ' The comparison is case-sensitive, so ".PDF" lands in the else branch.
-                If My.Computer.FileSystem.GetFileInfo(fileArray(i)).Extension = ".pdf" Then ' check  whether  the  f i l e s  are  pdf  f i l e  or  not
+                If My.Computer.FileSystem.GetFileInfo(fileArray(i)).Extension.ToLower = ".pdf" Then ' check  whether  the  f i l e s  are  pdf  f i l e  or  not
                     n = pageCountPDF(fileArray(i))
                     ' For a 12-page file this is "(1-12)/12".
                     filelistitem.SubItems.Add("(1-" + n.ToString + ")/" + n.ToString) ' column 1 - default set to all pages, Its format is (start_page_range - end_page_range)/totalpages
@@ -136,11 +138,16 @@ Public Class testform
         pcaption = "Validate the user input..."
 
 
+        ' The error output is read before waiting, so a full pipe can't stop pdftk.
+        Dim errText As String = errOut.ReadToEnd()
         ' ...and wait until it terminates
         testProcess.WaitForExit()
+        returncode = testProcess.ExitCode
         testProcess.Dispose()
-        MsgBox(errOut.ReadToEnd())
+        MsgBox(errText)
         errOut.Dispose()
+        ' A failed pdftk writes no dump, so an older one is not read.
+        If returncode <> 0 Then Return 0
 
         ' Opened only after the process has exited, so the dump is complete.
         Dim fs As New System.IO.FileStream(Environment.CurrentDirectory + "\temp1.txt", System.IO.FileMode.Open, System.IO.FileAccess.Read)
@@ -159,11 +166,11 @@ Public Class testform
 
     ''' <summary>
     ''' Reads from the class field temp, not a parameter, so callers set temp first. Copies
-    ''' characters from index up to Endchar; at most 101 fit in the buffer, and Nothing is returned
+    ''' characters from index up to Endchar into a buffer as long as temp, and Nothing is returned
     ''' if Endchar never appears.
     ''' </summary>
     Function Parse_string(ByVal index As Integer, ByVal Endchar As Char) As String
-        Dim server(100) As Char
+        Dim server(temp.Length) As Char
         Dim target As String
         Dim i As Integer = 0
         For j = index To temp.Length - 1
@@ -172,9 +179,8 @@ Public Class testform
                 i = i + 1
             Else
                 target = New String(server)
-                ' The buffer holds 101 chars (0 to 100), so removing 101 - i keeps only the i
-                ' characters copied.
-                target = target.Remove(i, 101 - i)
+                ' Removing the rest of the buffer keeps only the i characters copied.
+                target = target.Remove(i, server.Length - i)
                 Exit For
             End If
         Next
