@@ -243,6 +243,10 @@ Partial Public Class Form1
                 Exit Sub
             End If
             Dim total As Integer = Page_Count(txtinput.Text)
+            If total = 0 Then
+                MsgBox("Could not read the pages of " & txtinput.Text & "!", MsgBoxStyle.Critical)
+                Exit Sub
+            End If
             For first As Integer = 1 To total Step size
                 parts.Add(first & "-" & Math.Min(first + size - 1, total))
             Next

@@ -51,6 +51,12 @@ Public Class SplitTests
         f.txtmethod2.Text = "1-2"
         f.txtoutputfilename.Text = ""
         Assert.Equal({"Please enter the base file name!"}, Click(f.cmdsplit))
+        f.txtoutputfilename.Text = "part"
+        f.txtinput.Text = Path.Combine(folder, "damaged.pdf")
+        File.WriteAllText(f.txtinput.Text, "not a pdf")
+        Click(f.rbmethod1)
+        f.txtmethod1.Text = "2"
+        Assert.Equal({"Could not read the pages of " & f.txtinput.Text & "!"}, Click(f.cmdsplit))
         f.Close()
         Assert.Empty(Parts())
     End Sub
