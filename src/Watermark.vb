@@ -101,7 +101,7 @@ Public Class WATERMARK
         Catch ex As ArgumentException
         End Try
         ' If the size text is not numeric, the last valid size is kept.
-        If IsNumeric(tsfontsize.Text.ToString) = True Then
+        If IsNumeric(tsfontsize.Text) = True Then
             fn_size = CInt(tsfontsize.Text)
         End If
         SetSelectionFont()
@@ -115,7 +115,7 @@ Public Class WATERMARK
         Catch ex As ArgumentException
         End Try
         ' If the size text is not numeric, the last valid size is kept.
-        If IsNumeric(tsfontsize.Text.ToString) = True Then
+        If IsNumeric(tsfontsize.Text) = True Then
             fn_size = CInt(tsfontsize.Text)
         End If
         SetSelectionFont()
@@ -185,17 +185,13 @@ Public Class WATERMARK
         Me.Close()
     End Sub
     'SOLID WATERMARK
-    Private Sub WaterMark_Solid(ByVal File_Name As String, ByVal Txt_Message As String, ByVal Font_Name As String, ByVal Font_Style As String, ByVal Font_Size As String, ByVal Font_Color As String)
-        Dim Message As String = Txt_Message
-        Dim file_Name_ As String = File_Name
-        Dim Font_Name_ As String = Font_Name
-        ' The Single font size was passed as a string and converts to a whole number here, so
-        ' fractional sizes are rounded.
+    Private Sub WaterMark_Solid(ByVal File_Name As String, ByVal Txt_Message As String, ByVal Font_Name As String, ByVal Font_Style As FontStyle, ByVal Font_Size As Single, ByVal Font_Color As Integer)
+        ' The Single font size converts to a whole number here, so fractional sizes are rounded.
         Dim fontsize As Integer = Font_Size
         Dim font As XFont = New XFont(Font_Name, fontsize, Font_Style)
 
         'Watermarking document
-        Dim document As PdfDocument = PdfReader.Open(file_Name_)
+        Dim document As PdfDocument = PdfReader.Open(File_Name)
         If document.Version < 14 Then
             document.Version = 14
         End If
@@ -206,8 +202,7 @@ Public Class WATERMARK
             ' the watermark.
             Dim gfx As XGraphics = XGraphics.FromPdfPage(page, XGraphicsPdfPageOptions.Prepend)
 
-            Dim strsize As XSize = gfx.MeasureString(Message, font)
-            Dim center As Integer = page.Width.Value / 2
+            Dim strsize As XSize = gfx.MeasureString(Txt_Message, font)
 
             gfx.TranslateTransform(page.Width.Value / 2, page.Height.Value / 2)
             ' Rotate about the page centre by the angle of its diagonal so the text runs corner to
@@ -220,26 +215,23 @@ Public Class WATERMARK
             wmrk.Alignment = XStringAlignment.Near
             wmrk.LineAlignment = XLineAlignment.Near
 
-            Dim Brush As XBrush = New XSolidBrush(XColor.FromArgb(Convert.ToInt32(Font_Color)))
+            Dim Brush As XBrush = New XSolidBrush(XColor.FromArgb(Font_Color))
             ' Put the text box's top-left corner so that the box is centred before rotation. For a
             ' 595-wide page and a 200-wide string, x is 197.5. Because the rotation is about the
             ' centre, the text stays centred.
-            gfx.DrawString(Message, font, Brush, New XPoint((page.Width.Value - strsize.Width) / 2, (page.Height.Value - strsize.Height) / 2), wmrk)
+            gfx.DrawString(Txt_Message, font, Brush, New XPoint((page.Width.Value - strsize.Width) / 2, (page.Height.Value - strsize.Height) / 2), wmrk)
         Next
-        document.Save(file_Name_)
+        document.Save(File_Name)
         document.Close()
 
         ' The viewer then shows the file that was just written.
-        AxAcroPDF1.src = file_Name_
+        AxAcroPDF1.src = File_Name
     End Sub
     ' OUTLINE PATH
-    Private Sub WaterMark_OutLine(ByVal File_Name As String, ByVal Txt_Message As String, ByVal Font_Name As String, ByVal Font_Style As String, ByVal Font_Size As String, ByVal Font_Color As String)
-        Dim Message As String = Txt_Message
-        Dim file_Name_ As String = File_Name
-        Dim Font_Name_ As String = Font_Name
+    Private Sub WaterMark_OutLine(ByVal File_Name As String, ByVal Txt_Message As String, ByVal Font_Name As String, ByVal Font_Style As FontStyle, ByVal Font_Size As Single, ByVal Font_Color As Integer)
         Dim fontsize As Integer = Font_Size
         Dim font As XFont = New XFont(Font_Name, fontsize, Font_Style)
-        Dim document As PdfDocument = PdfReader.Open(file_Name_)
+        Dim document As PdfDocument = PdfReader.Open(File_Name)
         If document.Version < 14 Then
             document.Version = 14
         End If
@@ -247,7 +239,7 @@ Public Class WATERMARK
 
             Dim page As PdfPage = document.Pages(pageIndex)
             Dim gfx As XGraphics = XGraphics.FromPdfPage(page, XGraphicsPdfPageOptions.Prepend)
-            Dim strsize As XSize = gfx.MeasureString(Message, font)
+            Dim strsize As XSize = gfx.MeasureString(Txt_Message, font)
 
             gfx.TranslateTransform(page.Width.Value / 2, page.Height.Value / 2)
             gfx.RotateTransform(-Math.Atan(page.Height.Value / page.Width.Value) * 180 / Math.PI)
@@ -256,29 +248,26 @@ Public Class WATERMARK
             Dim Path As XGraphicsPath = New XGraphicsPath
             ' The glyph outlines become a path, and the pen with width 2 traces them without
             ' filling.
-            Path.AddString(Message, font.FontFamily, Font_Style, fontsize, New XPoint((page.Width.Value - strsize.Width) / 2, (page.Height.Value - strsize.Height) / 2), XStringFormat.Default)
+            Path.AddString(Txt_Message, font.FontFamily, Font_Style, fontsize, New XPoint((page.Width.Value - strsize.Width) / 2, (page.Height.Value - strsize.Height) / 2), XStringFormat.Default)
 
-            Dim ThePen As XPen = New XPen(XColor.FromArgb(Convert.ToInt32(Font_Color)), 2)
+            Dim ThePen As XPen = New XPen(XColor.FromArgb(Font_Color), 2)
             gfx.DrawPath(ThePen, Path)
 
         Next
 
-        document.Save(file_Name_)
+        document.Save(File_Name)
         document.Close()
 
-        AxAcroPDF1.src = file_Name_
+        AxAcroPDF1.src = File_Name
     End Sub
 
-    ' TRANSPAKRENT GRAPHICAL PATH
-    Private Sub WaterMark_Transparent(ByVal File_Name As String, ByVal Txt_Message As String, ByVal Font_Name As String, ByVal Font_Style As String, ByVal Font_Size As String, ByVal Font_Color As String)
-        Dim Message As String = Txt_Message
-        Dim file_Name_ As String = File_Name
-        Dim Font_Name_ As String = Font_Name
+    ' TRANSPARENT GRAPHICAL PATH
+    Private Sub WaterMark_Transparent(ByVal File_Name As String, ByVal Txt_Message As String, ByVal Font_Name As String, ByVal Font_Style As FontStyle, ByVal Font_Size As Single, ByVal Font_Color As Integer)
         Dim fontsize As Integer = Font_Size
         Dim font As XFont = New XFont(Font_Name, fontsize, Font_Style)
 
         'Watermarking document
-        Dim document As PdfDocument = PdfReader.Open(file_Name_)
+        Dim document As PdfDocument = PdfReader.Open(File_Name)
         ' PDFsharp stores the version as major*10+minor, so 14 means PDF 1.4, the first version
         ' that supports the transparency used by the fill below.
         If document.Version < 14 Then
@@ -291,28 +280,28 @@ Public Class WATERMARK
             ' Append draws on top of the existing content. The translucent fill lets the page show
             ' through, unlike the prepended solid and outline marks, which sit underneath it.
             Dim gfx As XGraphics = XGraphics.FromPdfPage(page, XGraphicsPdfPageOptions.Append)
-            Dim strsize As XSize = gfx.MeasureString(Message, font)
+            Dim strsize As XSize = gfx.MeasureString(Txt_Message, font)
 
             gfx.TranslateTransform(page.Width.Value / 2, page.Height.Value / 2)
             gfx.RotateTransform(-Math.Atan(page.Height.Value / page.Width.Value) * 180 / Math.PI)
             gfx.TranslateTransform(-page.Width.Value / 2, -page.Height.Value / 2)
 
             Dim Path As XGraphicsPath = New XGraphicsPath
-            Path.AddString(Message, font.FontFamily, Font_Style, fontsize, New XPoint((page.Width.Value - strsize.Width) / 2, (page.Height.Value - strsize.Height) / 2), XStringFormat.Default)
+            Path.AddString(Txt_Message, font.FontFamily, Font_Style, fontsize, New XPoint((page.Width.Value - strsize.Width) / 2, (page.Height.Value - strsize.Height) / 2), XStringFormat.Default)
 
-            ' The ARGB value arrives as a decimal string. Adding up to 10 changes only its low (blue)
-            ' byte, which stops at 255, so black, -16777216, becomes -16777206 and white stays white.
-            Dim ThePen As XPen = New XPen(XColor.FromArgb(Convert.ToInt32(Font_Color) + Math.Min(10, 255 - (Convert.ToInt32(Font_Color) And 255))), 0.5)
+            ' Adding up to 10 to the ARGB value changes only its low (blue) byte, which stops at 255,
+            ' so black, -16777216, becomes -16777206 and white stays white.
+            Dim ThePen As XPen = New XPen(XColor.FromArgb(Font_Color + Math.Min(10, 255 - (Font_Color And 255))), 0.5)
             ' The fill colour is fixed and does not follow the chosen colour. Alpha 50 of 255 is
             ' about 20% opaque. Only the pen uses the user's colour.
             Dim drawingBrush As XBrush = New XSolidBrush(XColor.FromArgb(50, 106, 90, 205))
             gfx.DrawPath(ThePen, drawingBrush, Path)
         Next
 
-        document.Save(file_Name_)
+        document.Save(File_Name)
         document.Close()
 
-        AxAcroPDF1.src = file_Name_
+        AxAcroPDF1.src = File_Name
     End Sub
 
     ''' <summary>
