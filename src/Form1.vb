@@ -6,9 +6,9 @@ Imports System.Security.Cryptography
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Public pid As String
+    Public pid As Integer
     Public pcaption As String
-    Private n As Integer
+    Private totalpages As Integer
 
     Friend WithEvents txtsaveaswatermark As System.Windows.Forms.TextBox
     Friend WithEvents txtwatermarkinput As System.Windows.Forms.TextBox
@@ -30,15 +30,12 @@ Partial Public Class Form1
         If rbpdfwatermark.Checked = True Then
             If Not Check_As_PDF(txtinputpdf.Text) Then Exit Sub
             If rbAppbackpdf.Checked = True Then
-                ' 1 puts the layer behind each page and 0 puts it over each page.
-                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, 1) Then Exit Sub
+                ' True puts the layer behind each page and False puts it over each page.
+                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, True) Then Exit Sub
             Else
-                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, 0) Then Exit Sub
+                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, False) Then Exit Sub
             End If
-            Dim a As MsgBoxResult
-            a = MsgBox("Successfully the given file is WaterMarked!" & vbNewLine & vbNewLine & "Do you want open?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
-
-            If a = MsgBoxResult.Yes Then
+            If MsgBox("Successfully the given file is WaterMarked!" & vbNewLine & vbNewLine & "Do you want open?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information) = MsgBoxResult.Yes Then
                 ' Starting a file path opens it with the program Windows associates with PDF
                 ' files.
                 System.Diagnostics.Process.Start(txtsaveaswatermark.Text)
@@ -50,14 +47,11 @@ Partial Public Class Form1
             ' The same temp name is reused on every run.
             WATERMARK.Create_PDF_From_Image(txtinputimage.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf")
             If rbAppbackimage.Checked = True Then
-                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, 1) Then Exit Sub
+                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, True) Then Exit Sub
             Else
-                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, 0) Then Exit Sub
+                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, False) Then Exit Sub
             End If
-            Dim b As MsgBoxResult
-            b = MsgBox("Successfully the given file is WaterMarked!" & vbNewLine & vbNewLine & "Do you want open?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
-
-            If b = MsgBoxResult.Yes Then
+            If MsgBox("Successfully the given file is WaterMarked!" & vbNewLine & vbNewLine & "Do you want open?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information) = MsgBoxResult.Yes Then
                 System.Diagnostics.Process.Start(txtsaveaswatermark.Text)
             End If
         End If
@@ -70,16 +64,15 @@ Partial Public Class Form1
         If Not Check_As_PDF(txtwatermarkinput.Text) Then Exit Sub
         If Not Check_As_PDF(txtinputpdf.Text) Then Exit Sub
         Dim f As New System.IO.FileInfo(txtwatermarkinput.Text)
-        Dim a As String
-        a = System.IO.Path.GetTempPath()
+        Dim TEMP_PATH As String = System.IO.Path.GetTempPath()
         ' Overwrite is True so repeated previews can replace the previous temp file.
-        f.CopyTo(a + "tempsivxhypotek.pdf", True)
+        f.CopyTo(TEMP_PATH + "tempsivxhypotek.pdf", True)
         If rbAppbackpdf.Checked = True Then
-            Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, a + "tempsivxhypotek.pdf", 1)
+            Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, TEMP_PATH + "tempsivxhypotek.pdf", True)
         Else
-            Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, a + "tempsivxhypotek.pdf", 0)
+            Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, TEMP_PATH + "tempsivxhypotek.pdf", False)
         End If
-        Axwatermark.src = (a + "tempsivxhypotek.pdf")
+        Axwatermark.src = TEMP_PATH + "tempsivxhypotek.pdf"
     End Sub
 
     Private Sub cmdimagepreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdimagepreview.Click
@@ -87,45 +80,43 @@ Partial Public Class Form1
         If Not Check_As_Image(txtinputimage.Text) Then Exit Sub
         ' Copy file using FileInfo object.
         Dim f As New System.IO.FileInfo(txtwatermarkinput.Text)
-        Dim a As String
-        a = System.IO.Path.GetTempPath()
-        f.CopyTo(a + "tempsivxhypotek.pdf", True)
-        WATERMARK.Create_PDF_From_Image(txtinputimage.Text, a + "tempsivxhypotek1.pdf")
-        Dim t As New System.IO.FileInfo(a + "tempsivxhypotek1.pdf")
+        Dim TEMP_PATH As String = System.IO.Path.GetTempPath()
+        f.CopyTo(TEMP_PATH + "tempsivxhypotek.pdf", True)
+        WATERMARK.Create_PDF_From_Image(txtinputimage.Text, TEMP_PATH + "tempsivxhypotek1.pdf")
+        Dim imagepdf As New System.IO.FileInfo(TEMP_PATH + "tempsivxhypotek1.pdf")
         ' Checks that the image conversion produced a file before pdftk reads it.
-        If (t.Exists = True) Then
+        If imagepdf.Exists = True Then
             If rbAppbackimage.Checked = True Then
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "tempsivxhypotek1.pdf", a + "tempsivxhypotek.pdf", 1)
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, TEMP_PATH + "tempsivxhypotek1.pdf", TEMP_PATH + "tempsivxhypotek.pdf", True)
             Else
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "tempsivxhypotek1.pdf", a + "tempsivxhypotek.pdf", 0)
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, TEMP_PATH + "tempsivxhypotek1.pdf", TEMP_PATH + "tempsivxhypotek.pdf", False)
             End If
-            Axwatermark.src = (a + "tempsivxhypotek.pdf")
+            Axwatermark.src = TEMP_PATH + "tempsivxhypotek.pdf"
         Else
             MsgBox("Wait for some time!", MsgBoxStyle.OkOnly)
             If rbAppbackimage.Checked = True Then
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "tempsivxhypotek1.pdf", a + "tempsivxhypotek.pdf", 1)
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, TEMP_PATH + "tempsivxhypotek1.pdf", TEMP_PATH + "tempsivxhypotek.pdf", True)
             Else
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, a + "tempsivxhypotek1.pdf", a + "tempsivxhypotek.pdf", 0)
+                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, TEMP_PATH + "tempsivxhypotek1.pdf", TEMP_PATH + "tempsivxhypotek.pdf", False)
             End If
-            Axwatermark.src = (a + "tempsivxhypotek.pdf")
+            Axwatermark.src = TEMP_PATH + "tempsivxhypotek.pdf"
         End If
     End Sub
     ''' <summary>
     ''' Runs pdftk on Source_Filename and writes Destination_Filename with Back_Filename laid behind
-    ''' every page when bool is True, or over every page when False. Callers pass 1 or 0, which
-    ''' convert to True or False. False, after a message, when pdftk failed.
+    ''' every page when background is True, or over every page when False. False, after a message,
+    ''' when pdftk failed.
     ''' </summary>
-    Private Function Apply_PDF_As_Background_Or_Stamp(ByVal Source_Filename As String, ByVal Back_Filename As String, ByVal Destination_Filename As String, ByVal bool As Boolean) As Boolean
-        ' Chr(34) is a double quote. Each path is quoted so that spaces in a path do not split it
-        ' into several pdftk arguments.
-        Dim comma As String = Chr(34)
-        Dim f As String
-        If bool = True Then
-            f = " background " + comma + Back_Filename + comma
+    Private Function Apply_PDF_As_Background_Or_Stamp(ByVal Source_Filename As String, ByVal Back_Filename As String, ByVal Destination_Filename As String, ByVal background As Boolean) As Boolean
+        ' Each path is quoted so that spaces in a path do not split it into several pdftk arguments.
+        Dim quote As String = ControlChars.Quote
+        Dim layer As String
+        If background = True Then
+            layer = " background " + quote + Back_Filename + quote
         Else
-            f = " stamp " + comma + Back_Filename + comma
+            layer = " stamp " + quote + Back_Filename + quote
         End If
-        Dim args As String = " " + comma + Source_Filename + comma + f + " output " + comma + Destination_Filename + comma
+        Dim args As String = " " + quote + Source_Filename + quote + layer + " output " + quote + Destination_Filename + quote
         If Run_Pdftk(args, "WaterMarking " + Source_Filename + "...") <> 0 Then
             MsgBox("Could not watermark " & Source_Filename & "!", MsgBoxStyle.Critical)
             Return False
@@ -273,10 +264,10 @@ Partial Public Class Form1
             MsgBox("Please enter the base file name!", MsgBoxStyle.Critical)
             Exit Sub
         End If
-        Dim comma As String = Chr(34)
+        Dim quote As String = ControlChars.Quote
         For i As Integer = 0 To parts.Count - 1
             Dim part As String = System.IO.Path.Combine(folder, txtoutputfilename.Text.Trim() & "_" & (i + 1) & ".pdf")
-            If Run_Pdftk(" " + comma + txtinput.Text + comma + " cat " + parts(i) + " output " + comma + part + comma, "Splitting " + txtinput.Text + "...") <> 0 Then
+            If Run_Pdftk(" " + quote + txtinput.Text + quote + " cat " + parts(i) + " output " + quote + part + quote, "Splitting " + txtinput.Text + "...") <> 0 Then
                 MsgBox("Could not write " & part & "!" & vbNewLine & "Please check the page range.", MsgBoxStyle.Critical)
                 Exit Sub
             End If
@@ -296,7 +287,7 @@ Partial Public Class Form1
 #End Region
 #Region "Merge"
     Private previndex As Integer
-    Private t() As String
+    Private rangetotal() As String
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ListView1.FullRowSelect = True
@@ -331,9 +322,9 @@ Partial Public Class Form1
     Private Sub Add_Files(ByVal fileArray() As String)
         For Each file As String In fileArray
             If System.IO.Path.GetExtension(file).ToLower = ".pdf" Then
-                n = Page_Count(file)
+                totalpages = Page_Count(file)
                 Dim filelistitem As New ListViewItem(file)
-                filelistitem.SubItems.Add("(1-" + n.ToString + ")/" + n.ToString)
+                filelistitem.SubItems.Add("(1-" + totalpages.ToString + ")/" + totalpages.ToString)
                 filelistitem.SubItems.Add("0")
                 ListView1.Items.Add(filelistitem)
                 ' Points the options panel at the file just added.
@@ -354,16 +345,16 @@ Partial Public Class Form1
         Dim item As ListViewItem = ListView1.Items(index)
         gbadvancedoption.Enabled = True
         txtfilename.Text = item.Text
-        ' t(0) is the bracketed range and t(1) the total; the option handlers rebuild column 1
-        ' from t(1).
-        t = item.SubItems(1).Text.Split("/")
-        txttotalpages.Text = "Total Pages : " + t(1)
+        ' rangetotal(0) is the bracketed range and rangetotal(1) the total; the option handlers
+        ' rebuild column 1 from rangetotal(1).
+        rangetotal = item.SubItems(1).Text.Split("/")
+        txttotalpages.Text = "Total Pages : " + rangetotal(1)
         If item.SubItems(2).Text = "0" Then
             txtmergerange.Clear()
             txtmergerange.Enabled = False
             rballpages.Checked = True
         Else
-            txtmergerange.Text = t(0).Trim("("c, ")"c)
+            txtmergerange.Text = rangetotal(0).Trim("("c, ")"c)
             rbpagerange.Checked = True
             txtmergerange.Enabled = True
         End If
@@ -373,7 +364,7 @@ Partial Public Class Form1
     Private Sub txtmergerange_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtmergerange.TextChanged
         ' An empty box leaves the stored range unchanged.
         If txtmergerange.Text = "" Then Exit Sub
-        ListView1.Items.Item(previndex).SubItems(1).Text = "(" + txtmergerange.Text + ")" + "/" + t(1)
+        ListView1.Items.Item(previndex).SubItems(1).Text = "(" + txtmergerange.Text + ")" + "/" + rangetotal(1)
         ListView1.Items.Item(previndex).SubItems(2).Text = "1"
     End Sub
 
@@ -381,7 +372,7 @@ Partial Public Class Form1
         txtmergerange.Clear()
         txtmergerange.Enabled = False
         If previndex > -1 Then
-            ListView1.Items.Item(previndex).SubItems(1).Text = "(1-" + t(1) + ")" + "/" + t(1)
+            ListView1.Items.Item(previndex).SubItems(1).Text = "(1-" + rangetotal(1) + ")" + "/" + rangetotal(1)
             ListView1.Items.Item(previndex).SubItems(2).Text = "0"
         End If
     End Sub
@@ -434,12 +425,12 @@ Partial Public Class Form1
         If Not Save_File() Then Exit Sub
         ' Each file gets a pdftk handle, AA for the first and AB for the next; a range such as
         ' "(3,4,5-10)" becomes "AA3 AA4 AA5-10".
-        Dim comma As String = Chr(34)
+        Dim quote As String = ControlChars.Quote
         Dim inputs As String = ""
         Dim pages As String = ""
         For Each item As ListViewItem In ListView1.Items
             Dim handle As String = Chr(65 + item.Index \ 26) & Chr(65 + item.Index Mod 26)
-            inputs += " " + handle + "=" + comma + item.Text + comma
+            inputs += " " + handle + "=" + quote + item.Text + quote
             If item.SubItems(2).Text = "0" Then
                 pages += " " + handle
             Else
@@ -448,7 +439,7 @@ Partial Public Class Form1
                 Next
             End If
         Next
-        If Run_Pdftk(inputs + " cat" + pages + " output " + comma + SaveFileDialog1.FileName + comma, "Merging " + SaveFileDialog1.FileName + "...") <> 0 Then
+        If Run_Pdftk(inputs + " cat" + pages + " output " + quote + SaveFileDialog1.FileName + quote, "Merging " + SaveFileDialog1.FileName + "...") <> 0 Then
             MsgBox("Could not merge the files!" & vbNewLine & "Please check the page ranges.", MsgBoxStyle.Critical)
         Else
             MsgBox("Successfully the given files are merged!", MsgBoxStyle.Information)
@@ -471,11 +462,11 @@ Partial Public Class Form1
             MsgBox("Please enter the owner password or the user password!", MsgBoxStyle.Critical)
             Exit Sub
         End If
-        Dim comma As String = Chr(34)
-        Dim args As String = " " + comma + txtinputencrypt.Text + comma + " output " + comma + txtsaveasencrypt.Text + comma
+        Dim quote As String = ControlChars.Quote
+        Dim args As String = " " + quote + txtinputencrypt.Text + quote + " output " + quote + txtsaveasencrypt.Text + quote
         If rb40bit.Checked Then args += " encrypt_40bit" Else args += " encrypt_128bit"
-        If txtownerpassencrypt.Text <> "" Then args += " owner_pw " + comma + txtownerpassencrypt.Text + comma
-        If txtuserpassencrypt.Text <> "" Then args += " user_pw " + comma + txtuserpassencrypt.Text + comma
+        If txtownerpassencrypt.Text <> "" Then args += " owner_pw " + quote + txtownerpassencrypt.Text + quote
+        If txtuserpassencrypt.Text <> "" Then args += " user_pw " + quote + txtuserpassencrypt.Text + quote
         If Run_Pdftk(args, "Encrypting " + txtinputencrypt.Text + "...") <> 0 Then
             MsgBox("Could not encrypt " & txtinputencrypt.Text & "!", MsgBoxStyle.Critical)
         Else
@@ -496,10 +487,10 @@ Partial Public Class Form1
         If Not Check_As_Saveas(txtsaveasdecrypt.Text) Then Exit Sub
         ' pdftk opens the file with the owner password, or with the user password where the file
         ' has no owner password, and writes the copy without encryption.
-        Dim comma As String = Chr(34)
-        Dim args As String = " " + comma + txtinputdecrypt.Text + comma
-        If txtownerpassdecrypt.Text <> "" Then args += " input_pw " + comma + txtownerpassdecrypt.Text + comma
-        If Run_Pdftk(args + " output " + comma + txtsaveasdecrypt.Text + comma, "Decrypting " + txtinputdecrypt.Text + "...") <> 0 Then
+        Dim quote As String = ControlChars.Quote
+        Dim args As String = " " + quote + txtinputdecrypt.Text + quote
+        If txtownerpassdecrypt.Text <> "" Then args += " input_pw " + quote + txtownerpassdecrypt.Text + quote
+        If Run_Pdftk(args + " output " + quote + txtsaveasdecrypt.Text + quote, "Decrypting " + txtinputdecrypt.Text + "...") <> 0 Then
             MsgBox("The password is wrong, or the file could not be read!" & vbNewLine & "Please enter the owner password, or the user password if it has no owner password.", MsgBoxStyle.Critical)
         Else
             MsgBox("Successfully the given file is decrypted!", MsgBoxStyle.Information)
@@ -568,20 +559,12 @@ Partial Public Class Form1
 #Region "Link Click"
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
 
-        Dim a As String
-        Dim ic As String
-        ic = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
-        a = ic + "\Internet Explorer\IEXPLORE.EXE " + "https://sourceforge.net/projects/pdfexploiter"
-        Call Shell(a, AppWinStyle.MinimizedFocus)
+        Call Shell(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + "\Internet Explorer\IEXPLORE.EXE " + "https://sourceforge.net/projects/pdfexploiter", AppWinStyle.MinimizedFocus)
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
-        Dim a As String
-        Dim ic As String
-        ic = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
-        a = ic + "\Internet Explorer\IEXPLORE.EXE " + "https://sourceforge.net/projects/pdfexploiter"
-        Call Shell(a, AppWinStyle.MinimizedFocus)
+        Call Shell(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + "\Internet Explorer\IEXPLORE.EXE " + "https://sourceforge.net/projects/pdfexploiter", AppWinStyle.MinimizedFocus)
     End Sub
 #End Region
 
