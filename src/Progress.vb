@@ -1,6 +1,5 @@
 Imports System.Diagnostics
 Public Class Progress
-    Private procname As String
     Private flag As Integer
     ''' <summary>
     ''' Closing is cancelled until the pdftk process has exited, so the dialog cannot be dismissed

@@ -1,10 +1,9 @@
 Public Class testform
-    Dim flag As Integer
-    Dim n As Integer
+    Dim totalpages As Integer
     Dim previndex As Integer
-    Public pid, pcaption As String
+    Public pid As Integer, pcaption As String
     Dim temp As String
-    Dim t() As String
+    Dim rangetotal() As String
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
 
@@ -44,31 +43,31 @@ Public Class testform
     Private Sub ListView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView1.Click
 
 
-        'Get  the  index  of  the  selected  item
+        'Get the index of the selected item
         previndex = ListView1.SelectedItems.Item(0).Index
 
         txtfilename.Text = ListView1.Items.Item(previndex).SubItems(0).Text ' Selected File Name
 
-        ' Column 1 is "(range)/total", so t(0) is the bracketed range and t(1) the total. t stays
-        ' in a field because the radio buttons and txtmergerange_Leave rebuild the column from
-        ' t(1).
-        t = ListView1.Items.Item(previndex).SubItems(1).Text.Split("/")
+        ' Column 1 is "(range)/total", so rangetotal(0) is the bracketed range and rangetotal(1) the
+        ' total. rangetotal stays in a field because the radio buttons and txtmergerange_Leave
+        ' rebuild the column from rangetotal(1).
+        rangetotal = ListView1.Items.Item(previndex).SubItems(1).Text.Split("/")
 
-        txttotalpages.Text = "Total Pages : " + t(1) ' Total Page Count
+        txttotalpages.Text = "Total Pages : " + rangetotal(1) ' Total Page Count
 
-        If ListView1.Items.Item(previndex).SubItems(2).Text = Chr(48) Then ' All Pages option is selected earlier
+        If ListView1.Items.Item(previndex).SubItems(2).Text = "0" Then ' All Pages option is selected earlier
             txtmergerange.Clear()
             txtmergerange.Enabled = False
             rballpages.Checked = True
         Else
-            txtmergerange.Text = t(0) 'Page Range
+            txtmergerange.Text = rangetotal(0) 'Page Range
 
 
             If txtmergerange.Text.Contains("(") = True Or txtmergerange.Text.Contains(")") = True Then
                 temp = txtmergerange.Text
                 ' Starts after the leading "(" and stops at ")", so "(3,4,6-10)" becomes
                 ' "3,4,6-10".
-                txtmergerange.Text = Parse_string(1, Chr(41))
+                txtmergerange.Text = Parse_string(1, ")"c)
             End If
             rbpagerange.Checked = True
             txtmergerange.Enabled = True
@@ -89,23 +88,23 @@ Public Class testform
                 filelistitem = New ListViewItem
                 filelistitem.Text = fileArray(i)
 
-                If My.Computer.FileSystem.GetFileInfo(fileArray(i)).Extension.ToLower = ".pdf" Then ' check  whether  the  f i l e s  are  pdf  f i l e  or  not
-                    n = pageCountPDF(fileArray(i))
+                If My.Computer.FileSystem.GetFileInfo(fileArray(i)).Extension.ToLower = ".pdf" Then ' check whether the files are pdf files or not
+                    totalpages = pageCountPDF(fileArray(i))
                     ' For a 12-page file this is "(1-12)/12".
-                    filelistitem.SubItems.Add("(1-" + n.ToString + ")/" + n.ToString) ' column 1 - default set to all pages, Its format is (start_page_range - end_page_range)/totalpages
+                    filelistitem.SubItems.Add("(1-" + totalpages.ToString + ")/" + totalpages.ToString) ' column 1 - default set to all pages, Its format is (start_page_range - end_page_range)/totalpages
                     ' Column 2 holds "0" for all pages and "1" for a custom range; ListView1_Click
                     ' restores the option from it.
-                    filelistitem.SubItems.Add("0") 'column  2  -  if  this  field  is  set  =  0 ,  i t   is  used  for computing all pages for merging PDF
+                    filelistitem.SubItems.Add("0") 'column 2 - if this field is set = 0, it is used for computing all pages for merging PDF
                     ListView1.Items.Add(filelistitem)
                     ' Points the options panel at the file just added, so edits apply to the last
                     ' dropped PDF.
                     previndex = ListView1.Items.Count - 1
-                    t = filelistitem.SubItems(1).Text.Split("/")
+                    rangetotal = filelistitem.SubItems(1).Text.Split("/")
                     gbadvancedoption.Enabled = True
                     txtfilename.Text = fileArray(i)
-                    txttotalpages.Text = "Total Pages : " + n.ToString
+                    txttotalpages.Text = "Total Pages : " + totalpages.ToString
                 Else
-                    MsgBox(My.Computer.FileSystem.GetFileInfo(fileArray(i)).Extension + " is not allowed" + Chr(13) + Chr(10) + Chr(13) + Chr(10) + Chr(13) + Chr(10) + "Please Drag and drop PDF files alone!", MsgBoxStyle.Critical)
+                    MsgBox(My.Computer.FileSystem.GetFileInfo(fileArray(i)).Extension + " is not allowed" + vbCrLf + vbCrLf + vbCrLf + "Please Drag and drop PDF files alone!", MsgBoxStyle.Critical)
 
                 End If
 
@@ -117,22 +116,21 @@ Public Class testform
 
  
     Function pageCountPDF(ByRef pdfFile As String) As Integer
-        Dim MyProcess As New Process()
         Dim testProcess As New Process()
         ' pdftk writes its dump to temp1.txt in the current directory, overwriting it on every
         ' call; the file is read back below.
-        Dim myarguments As String = "" + Chr(34) + pdfFile + Chr(34) + " dump_data output " + Chr(34) + Environment.CurrentDirectory + "\temp1.txt" + Chr(34)
+        Dim myarguments As String = ControlChars.Quote + pdfFile + ControlChars.Quote + " dump_data output " + ControlChars.Quote + Environment.CurrentDirectory + "\temp1.txt" + ControlChars.Quote
         Dim returncode As Integer = 0
         Dim totalpage As String
         testProcess.StartInfo.FileName = "c:\windows\system32\pdftk.exe"
         testProcess.StartInfo.Arguments = myarguments
-        ' Don't  show  a  window  comamnd  prompt
+        ' Don't show a command prompt window
         testProcess.StartInfo.UseShellExecute = False
-        ' Redirect  the  standard  error
+        ' Redirect the standard error
         testProcess.StartInfo.RedirectStandardError = True
-        Dim tempoutput As Boolean = testProcess.Start()
+        testProcess.Start()
 
-        ' Read  the  standard  error
+        ' Read the standard error
         Dim errOut As System.IO.StreamReader = testProcess.StandardError
         pid = testProcess.Id
         pcaption = "Validate the user input..."
@@ -170,17 +168,17 @@ Public Class testform
     ''' if Endchar never appears.
     ''' </summary>
     Function Parse_string(ByVal index As Integer, ByVal Endchar As Char) As String
-        Dim server(temp.Length) As Char
+        Dim buffer(temp.Length) As Char
         Dim target As String
         Dim i As Integer = 0
         For j = index To temp.Length - 1
             If (temp(j) <> Endchar) Then
-                server(i) = temp(j)
+                buffer(i) = temp(j)
                 i = i + 1
             Else
-                target = New String(server)
+                target = New String(buffer)
                 ' Removing the rest of the buffer keeps only the i characters copied.
-                target = target.Remove(i, server.Length - i)
+                target = target.Remove(i, buffer.Length - i)
                 Exit For
             End If
         Next
@@ -217,7 +215,7 @@ Public Class testform
             Exit Sub
         End If
         ' default is computing all the pages, only if the user enters some page string then we update our page count
-        ListView1.Items.Item(previndex).SubItems(1).Text = "(" + txtmergerange.Text + ")" + "/" + t(1)
+        ListView1.Items.Item(previndex).SubItems(1).Text = "(" + txtmergerange.Text + ")" + "/" + rangetotal(1)
 
         ' Marks the item as a custom range.
         ListView1.Items.Item(previndex).SubItems(2).Text = "1"
@@ -228,13 +226,13 @@ Public Class testform
 
         Dim MyProcess As New Process()
         MyProcess.StartInfo.FileName = "c:\windows\system32\pdftk.exe"
-        MyProcess.StartInfo.Arguments = "A=" + Chr(34) + "C:\Documents and Settings\jdoe\Desktop\RTI_Info\mydoc.128.pdf 123" + Chr(34) + " dump_data output " + Chr(34) + Environment.CurrentDirectory + "\temp1.txt" + Chr(34)
+        MyProcess.StartInfo.Arguments = "A=" + ControlChars.Quote + "C:\Documents and Settings\jdoe\Desktop\RTI_Info\mydoc.128.pdf 123" + ControlChars.Quote + " dump_data output " + ControlChars.Quote + Environment.CurrentDirectory + "\temp1.txt" + ControlChars.Quote
 
         MyProcess.StartInfo.UseShellExecute = False
 
         MyProcess.StartInfo.RedirectStandardError = True
-        Dim FirstOne As Boolean = MyProcess.Start
-        ' Read  the  standard  error
+        MyProcess.Start()
+        ' Read the standard error
         Dim out As System.IO.StreamReader = MyProcess.StandardError
         MyProcess.Dispose()
         MsgBox(out.ReadToEnd())
@@ -249,7 +247,7 @@ Public Class testform
             txtmergerange.Clear()
             txtmergerange.Enabled = False
             If previndex > -1 Then
-                ListView1.Items.Item(previndex).SubItems(1).Text = "(1-" + t(1) + ")" + "/" + t(1)
+                ListView1.Items.Item(previndex).SubItems(1).Text = "(1-" + rangetotal(1) + ")" + "/" + rangetotal(1)
                 ListView1.Items.Item(previndex).SubItems(2).Text = "0"
             End If
         End If
