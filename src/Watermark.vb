@@ -43,10 +43,9 @@ Public Class WATERMARK
             If BOLD_BUTTON.Checked Then fs = fs Or FontStyle.Bold Else fs = fs Or FontStyle.Regular
             If ITALIC_BUTTON.Checked Then fs = fs Or FontStyle.Italic
             If UNDERLINE_BUTTON.Checked Then fs = fs Or FontStyle.Underline
-            Dim fn As New Font(fn_fam, fn_size, fs)
             ' This sets the font of the whole box, not just the selection. Preview and Apply read
             ' this font back, so the watermark always uses a single font.
-            txtwatermark.Font = New Font(fn, fs)
+            txtwatermark.Font = New Font(fn_fam, fn_size, fs)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
