@@ -29,12 +29,8 @@ Partial Public Class Form1
 
         If rbpdfwatermark.Checked = True Then
             If Not Check_As_PDF(txtinputpdf.Text) Then Exit Sub
-            If rbAppbackpdf.Checked = True Then
-                ' True puts the layer behind each page and False puts it over each page.
-                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, True) Then Exit Sub
-            Else
-                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, False) Then Exit Sub
-            End If
+            ' Apply as Background puts the layer behind each page, and Apply as Stamp over each page.
+            If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, txtsaveaswatermark.Text, rbAppbackpdf.Checked) Then Exit Sub
             If MsgBox("Successfully the given file is WaterMarked!" & vbNewLine & vbNewLine & "Do you want open?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information) = MsgBoxResult.Yes Then
                 ' Starting a file path opens it with the program Windows associates with PDF
                 ' files.
@@ -46,11 +42,7 @@ Partial Public Class Form1
             ' An image is first turned into a temporary PDF because pdftk layers only PDF files.
             ' The same temp name is reused on every run.
             WATERMARK.Create_PDF_From_Image(txtinputimage.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf")
-            If rbAppbackimage.Checked = True Then
-                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, True) Then Exit Sub
-            Else
-                If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, False) Then Exit Sub
-            End If
+            If Not Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, System.IO.Path.GetTempPath() & "tempsivxhypotek1.pdf", txtsaveaswatermark.Text, rbAppbackimage.Checked) Then Exit Sub
             If MsgBox("Successfully the given file is WaterMarked!" & vbNewLine & vbNewLine & "Do you want open?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information) = MsgBoxResult.Yes Then
                 System.Diagnostics.Process.Start(txtsaveaswatermark.Text)
             End If
@@ -67,11 +59,7 @@ Partial Public Class Form1
         Dim TEMP_PATH As String = System.IO.Path.GetTempPath()
         ' Overwrite is True so repeated previews can replace the previous temp file.
         f.CopyTo(TEMP_PATH + "tempsivxhypotek.pdf", True)
-        If rbAppbackpdf.Checked = True Then
-            Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, TEMP_PATH + "tempsivxhypotek.pdf", True)
-        Else
-            Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, TEMP_PATH + "tempsivxhypotek.pdf", False)
-        End If
+        Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, txtinputpdf.Text, TEMP_PATH + "tempsivxhypotek.pdf", rbAppbackpdf.Checked)
         Axwatermark.src = TEMP_PATH + "tempsivxhypotek.pdf"
     End Sub
 
@@ -85,22 +73,9 @@ Partial Public Class Form1
         WATERMARK.Create_PDF_From_Image(txtinputimage.Text, TEMP_PATH + "tempsivxhypotek1.pdf")
         Dim imagepdf As New System.IO.FileInfo(TEMP_PATH + "tempsivxhypotek1.pdf")
         ' Checks that the image conversion produced a file before pdftk reads it.
-        If imagepdf.Exists = True Then
-            If rbAppbackimage.Checked = True Then
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, TEMP_PATH + "tempsivxhypotek1.pdf", TEMP_PATH + "tempsivxhypotek.pdf", True)
-            Else
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, TEMP_PATH + "tempsivxhypotek1.pdf", TEMP_PATH + "tempsivxhypotek.pdf", False)
-            End If
-            Axwatermark.src = TEMP_PATH + "tempsivxhypotek.pdf"
-        Else
-            MsgBox("Wait for some time!", MsgBoxStyle.OkOnly)
-            If rbAppbackimage.Checked = True Then
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, TEMP_PATH + "tempsivxhypotek1.pdf", TEMP_PATH + "tempsivxhypotek.pdf", True)
-            Else
-                Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, TEMP_PATH + "tempsivxhypotek1.pdf", TEMP_PATH + "tempsivxhypotek.pdf", False)
-            End If
-            Axwatermark.src = TEMP_PATH + "tempsivxhypotek.pdf"
-        End If
+        If imagepdf.Exists = False Then MsgBox("Wait for some time!", MsgBoxStyle.OkOnly)
+        Apply_PDF_As_Background_Or_Stamp(txtwatermarkinput.Text, TEMP_PATH + "tempsivxhypotek1.pdf", TEMP_PATH + "tempsivxhypotek.pdf", rbAppbackimage.Checked)
+        Axwatermark.src = TEMP_PATH + "tempsivxhypotek.pdf"
     End Sub
     ''' <summary>
     ''' Runs pdftk on Source_Filename and writes Destination_Filename with Back_Filename laid behind
