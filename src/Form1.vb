@@ -532,12 +532,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 #Region "Link Click"
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-
-        Call Shell(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + "\Internet Explorer\IEXPLORE.EXE " + "https://sourceforge.net/projects/pdfexploiter", AppWinStyle.MinimizedFocus)
-    End Sub
-
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked, LinkLabel2.LinkClicked
 
         Call Shell(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + "\Internet Explorer\IEXPLORE.EXE " + "https://sourceforge.net/projects/pdfexploiter", AppWinStyle.MinimizedFocus)
     End Sub

@@ -93,21 +93,7 @@ Public Class WATERMARK
 
     End Sub
 
-    Private Sub tsfontname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsfontname.TextChanged
-        ' A partly typed or unknown name keeps the last valid family.
-        Try
-            fn_fam = New FontFamily(tsfontname.Text)
-        Catch ex As ArgumentException
-        End Try
-        ' If the size text is not numeric, the last valid size is kept.
-        If IsNumeric(tsfontsize.Text) = True Then
-            fn_size = CInt(tsfontsize.Text)
-        End If
-        SetSelectionFont()
-    End Sub
-
-    Private Sub tsfontsize_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsfontsize.TextChanged
-
+    Private Sub tsfont_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsfontname.TextChanged, tsfontsize.TextChanged
         ' A partly typed or unknown name keeps the last valid family.
         Try
             fn_fam = New FontFamily(tsfontname.Text)
