@@ -18,13 +18,11 @@ Public Class Progress
             Do While p.HasExited = False
                 Application.DoEvents()
             Loop
-            flag = 1
-            Me.Close()
         Catch ex As Exception
             ' The process is no longer found once it has exited, so the dialog closes as well.
-            flag = 1
-            Me.Close()
         End Try
+        flag = 1
+        Me.Close()
     End Sub
 
 End Class
