@@ -8,7 +8,6 @@ Partial Public Class Form1
 
     Public pid As Integer
     Public pcaption As String
-    Private totalpages As Integer
 
     Friend WithEvents txtsaveaswatermark As System.Windows.Forms.TextBox
     Friend WithEvents txtwatermarkinput As System.Windows.Forms.TextBox
@@ -297,7 +296,7 @@ Partial Public Class Form1
     Private Sub Add_Files(ByVal fileArray() As String)
         For Each file As String In fileArray
             If System.IO.Path.GetExtension(file).ToLower = ".pdf" Then
-                totalpages = Page_Count(file)
+                Dim totalpages As Integer = Page_Count(file)
                 Dim filelistitem As New ListViewItem(file)
                 filelistitem.SubItems.Add("(1-" + totalpages.ToString + ")/" + totalpages.ToString)
                 filelistitem.SubItems.Add("0")
